@@ -1,5 +1,9 @@
 Imports Newtonsoft.Json
 Public Class FrmAllMissions
+    ''' <summary>
+    ''' The report template the print button shows the rows through; FrmExportingExcel uses excl.
+    ''' </summary>
+    Protected template As String = "allreport"
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Me.Close()
     End Sub
@@ -96,7 +100,7 @@ Public Class FrmAllMissions
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         If dgv.Rows.Count <> 0 Then
             Dim pr As New Printing
-            pr.theprint(dgv)
+            pr.theprint(dgv, template)
         End If
     End Sub
 End Class

@@ -1,6 +1,12 @@
 Imports Newtonsoft.Json
 Public Class FrmReportIntelakJeha
     Public caser As Integer
+    ''' <summary>
+    ''' The columns the typed text is looked for in, and whether the dates bound the search: the
+    ''' start entity here, the start province or city and the search in the forms built on this one.
+    ''' </summary>
+    Protected cols As String() = {"jehaon"}
+    Protected bydate As Boolean = True
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Me.Close()
@@ -26,7 +32,7 @@ Public Class FrmReportIntelakJeha
             Exit Sub
         End If
 
-        Dim j As String = String.Format("Select *, (select fname + ' ' +fath + ' ' +  lname  from drivers where drivers.id = allof.driverid)  as 'dname' , (select mob1  from drivers where drivers.id = allof.driverid)  as 'dphone' from allof Where jehaon Like '%{0}%' And dtstart between '{1}' And '{2}'", txname.Text.Trim.Replace("'", "''"), Format(dtf.Value, "yyyy-MM-dd"), Format(dtt.Value, "yyyy-MM-dd"))
+        Dim j As String = String.Format("Select *, (select fname + ' ' +fath + ' ' +  lname  from drivers where drivers.id = allof.driverid)  as 'dname' , (select mob1  from drivers where drivers.id = allof.driverid)  as 'dphone' from allof Where (" & String.Join(" Or ", cols.Select(Function(c) c & " Like '%{0}%'")) & ")" & If(bydate, " And dtstart between '{1}' And '{2}'", ""), txname.Text.Trim.Replace("'", "''"), Format(dtf.Value, "yyyy-MM-dd"), Format(dtt.Value, "yyyy-MM-dd"))
         Dim dat As String = rw(j)
 
         Dim dsp As New List(Of allof)

@@ -61,6 +61,9 @@ Public Class FrmReportsRefDetailsBymoaredDriver
                 varer = String.Format("Select *,(select moror + ' ' + no as carno from cars where cars.id = allof.carid)  as 'carno', (select fname + ' ' +fath + ' ' +  lname  from drivers where drivers.id = allof.driverid)  as 'dname' , (select mob1  from drivers where drivers.id = allof.driverid)  as 'dphone' , (select thename from orgna where orgna.id = allof.orgid)  as 'oname'  from allof where moaredid= '{0}' And theref ='{1}'", cmb.SelectedValue, txref.Text.Trim().Replace("'", "''"))
             Case "driver"
                 varer = String.Format("Select *,(select moror + ' ' + no as carno from cars where cars.id = allof.carid)  as 'carno', (select fname + ' ' +fath + ' ' +  lname  from drivers where drivers.id = allof.driverid)  as 'dname' , (select mob1  from drivers where drivers.id = allof.driverid)  as 'dphone' , (select thename from orgna where orgna.id = allof.orgid)  as 'oname'  from allof where driverid= '{0}' And theref ='{1}'", cmb.SelectedValue, txref.Text.Trim().Replace("'", "''"))
+            Case "all", "notdone", "done"
+                ' FrmReportsRefDetails: every mission of the reference, or only those not done or done.
+                varer = String.Format("Select *,(select moror + ' ' + no as carno from cars where cars.id = allof.carid)  as 'carno', (select fname + ' ' +fath + ' ' +  lname  from drivers where drivers.id = allof.driverid)  as 'dname' , (select mob1  from drivers where drivers.id = allof.driverid)  as 'dphone' , (select thename from orgna where orgna.id = allof.orgid)  as 'oname'  from allof where theref ='{0}'", txref.Text.Trim().Replace("'", "''")) & If(caser = "all", "", $" And done = {If(caser = "done", 1, 0)}")
 
         End Select
 

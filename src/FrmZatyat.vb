@@ -17,6 +17,8 @@ Public Class FrmZatyat
 
     End Sub
     Sub filer()
+        dgv.Rows.Clear()
+        Dim lstdrivers As List(Of Drivers) = chosen()
         For i = 0 To lstdrivers.Count - 1
             dgv.Rows.Add()
             Dim idx = dgv.Rows.Count - 1
@@ -35,6 +37,13 @@ Public Class FrmZatyat
         Next
         lbquant.Text = dgv.Rows.Count
     End Sub
+    ''' <summary>
+    ''' The drivers listed: all of them here, those of the chosen supplier or owner in the forms
+    ''' built on this one.
+    ''' </summary>
+    Protected Overridable Function chosen() As List(Of Drivers)
+        Return publican.lstdrivers
+    End Function
     Private Function findcar(ByRef id As Integer) As String
         Dim st = "#"
         For i = 0 To lstcars.Count - 1

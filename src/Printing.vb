@@ -1,7 +1,7 @@
 Imports FastReport
 
 Public Class Printing
-    Public Sub theprint(ByRef dgv As DataGridView)
+    Public Sub theprint(ByRef dgv As DataGridView, Optional template As String = "allreport")
 
         Dim report1 As New Report()
 
@@ -10,7 +10,7 @@ Public Class Printing
         Dim basePath As String = My.Application.Info.DirectoryPath
 
         If Not basePath.Trim.EndsWith("\") Then basePath = basePath.Trim + "\"
-        path = basePath.Trim + "allreport.frx"
+        path = basePath.Trim + template + ".frx"
         csvpath = basePath.Trim + "all.csv"
 
         If IO.File.Exists(csvpath) Then

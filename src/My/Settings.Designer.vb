@@ -37,6 +37,18 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("localhost:8080")>
+        Public Property htmlserver() As String
+            Get
+                Return CType(Me("htmlserver"), String)
+            End Get
+            Set
+                Me("htmlserver") = Value
+            End Set
+        End Property
     End Class
 End Namespace
 

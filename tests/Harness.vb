@@ -1,0 +1,149 @@
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Reflection
+Imports Gateway
+Imports Newtonsoft.Json
+
+<Assembly: Apartment(Threading.ApartmentState.STA)>
+
+''' <summary>
+''' Starts the gateway stand-in in-process, with its protection set by this test run, and points
+''' the program's setting at it. Every test works in a fresh folder.
+''' </summary>
+<SetUpFixture>
+Public Class Harness
+    Public Shared Server As GatewayServer
+    Public Shared Work As String
+
+    <OneTimeSetUp>
+    Public Sub StartGateway()
+        Work = Path.Combine(Path.GetTempPath(), "missions-tests-" & Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(Work)
+        Environment.CurrentDirectory = Work
+        Dim listener As New TcpListener(IPAddress.Loopback, 0)
+        listener.Start()
+        Dim port = CType(listener.LocalEndpoint, IPEndPoint).Port
+        listener.Stop()
+        Server = New GatewayServer(port, Path.Combine(Work, "gateway"))
+        Server.ProtectionPresent = True
+        Server.Start()
+        Missions.My.MySettings.Default.htmlserver = $"localhost:{port}"
+    End Sub
+
+    <OneTimeTearDown>
+    Public Sub StopGateway()
+        For Each frm In Application.OpenForms.Cast(Of Form).ToList()
+            frm.Dispose()
+        Next
+        Server.Stop()
+    End Sub
+End Class
+
+''' <summary>
+''' What the tests do as a user: pump the window messages, answer the dialogs, read the database.
+''' </summary>
+Friend Module UI
+    ''' <summary>
+    ''' The answers the next dialogs get, in order: "Yes", "No" or "OK" for a message box, the text
+    ''' to type for an InputBox, or an action that works a dialog form of the program and closes it.
+    ''' </summary>
+    Public ReadOnly Answers As New Queue(Of Object)
+    ''' <summary>
+    ''' The texts of the message boxes shown since the last Answer call.
+    ''' </summary>
+    Public ReadOnly Messages As New List(Of String)
+    Private WithEvents ticker As Timer
+    Private ReadOnly handled As New HashSet(Of Form)
+
+    ''' <summary>
+    ''' The program's default form instances, as its own code names them.
+    ''' </summary>
+    Public Function Forms() As Missions.My.MyProject.MyForms
+        Return Missions.My.MyProject.Forms
+    End Function
+
+    Public Sub Answer(ParamArray answersin As Object())
+        Messages.Clear()
+        For Each a In answersin
+            Answers.Enqueue(a)
+        Next
+        If ticker Is Nothing Then
+            ticker = New Timer With {.Interval = 30}
+            ticker.Start()
+        End If
+    End Sub
+
+    Private Sub ticker_Tick(sender As Object, e As EventArgs) Handles ticker.Tick
+        For Each frm In Application.OpenForms.Cast(Of Form).ToList()
+            If Not frm.Visible OrElse Not frm.Modal OrElse handled.Contains(frm) OrElse TypeOf frm Is Missions.Waiter OrElse TypeOf frm Is Missions.imgwaiter Then Continue For
+            handled.Add(frm)
+            Dim a As Object = If(Answers.Count > 0, Answers.Dequeue(), "OK")
+            If frm.GetType().Name = "MessageBoxForm" Then
+                Messages.Add(CStr(frm.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm)))
+                frm.DialogResult = [Enum].Parse(GetType(DialogResult), CStr(a))
+            ElseIf TypeOf a Is Action(Of Form) Then
+                CType(a, Action(Of Form))(frm)
+            Else
+                frm.Controls.OfType(Of TextBox)().First().Text = CStr(a)
+                frm.DialogResult = DialogResult.OK
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Lets the window messages run for a while: Shown events, timers, dialogs.
+    ''' </summary>
+    Public Sub Pump(Optional ms As Integer = 300)
+        Dim till = Now.AddMilliseconds(ms)
+        Do
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop While Now < till
+    End Sub
+
+    ''' <summary>
+    ''' Opens a form the way the program does (inside the main window) and lets it load.
+    ''' </summary>
+    Public Function Open(Of T As Form)(frm As T) As T
+        Missions.publican.f(frm)
+        Pump()
+        Return frm
+    End Function
+
+    Public Function Sql(q As String) As String
+        Return Harness.Server.RunQuery(q)
+    End Function
+
+    Public Function Rows(Of T)(q As String) As List(Of T)
+        Return JsonConvert.DeserializeObject(Of List(Of T))(Sql(q))
+    End Function
+
+    ''' <summary>
+    ''' A name no other test uses.
+    ''' </summary>
+    Public Function Unique(prefix As String) As String
+        Return prefix & Guid.NewGuid.ToString("N").Substring(0, 8)
+    End Function
+
+    ''' <summary>
+    ''' Clicks a grid cell as a user does.
+    ''' </summary>
+    Public Sub ClickCell(dgv As DataGridView, col As Integer, row As Integer)
+        Dim m = GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance)
+        m.Invoke(dgv, {New DataGridViewCellEventArgs(col, row)})
+    End Sub
+
+    ''' <summary>
+    ''' Logs in as the first user, the way the program starts.
+    ''' </summary>
+    Public Sub Login()
+        If Forms.FrmBasic.Visible Then Return
+        Dim login = Forms.FrmLogin
+        login.Show()
+        Pump()
+        login.txname.Text = "admin"
+        login.txpass.Text = "admin"
+        login.Button8.PerformClick()
+        Pump()
+    End Sub
+End Module
