@@ -38,7 +38,7 @@ Public Class FrmAllReportRehlat
             End If
             If e.ColumnIndex = 13 Then
                 FrmInfoModi.oldid = Val(dgv.Item(11, e.RowIndex).Value)
-                FrmInfoModi.k = 2
+                FrmInfoModi.k = 1
                 FrmInfoModi.ShowDialog()
             End If
         End If

@@ -97,7 +97,7 @@ Public Class FrmBasic
     Private Sub getalllists()
         ' Every list keeps only rows with del = 0. Drivers, suppliers, owners, organisations and
         ' cities are ordered by name, while cars and governorates come in query order.
-        Dim sql As String = "Select *,fname + ' ' + lname as 'fullname',fname + ' ' + fath + ' ' + lname as 'threenames' from drivers where del = 0  order by fname"
+        Dim sql As String = "Select *,fname + ' ' + lname as 'fullname',fname + ' ' + fath + ' ' + lname as 'threenames',(Select fname + ' ' + lname as 'almalekname' from malek where malek.id = drivers.almalekid ) as 'almalekname' from drivers where del = 0  order by fname"
         Dim json As String = rw(sql)
         lstdrivers = Newtonsoft.Json.JsonConvert.DeserializeObject(Of List(Of Drivers))(json)
         sql = "Select *, moror + ' ' + no  as 'allof' from cars  where del = 0"

@@ -62,12 +62,12 @@ Public Class FrmCars
 
     Private Sub lst_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lst.SelectedIndexChanged
         If lst.SelectedIndex = -1 Then
-            txno.Text = ""
-            txmoror.Text = ""
-            txkind.Text = ""
-            txcolor.Text = ""
-            txmodel.Text = ""
-            txdetails.Text = ""
+            lbnum.Text = ""
+            lbmoror.Text = ""
+            lbkind.Text = ""
+            lbcolor.Text = ""
+            lbmodel.Text = ""
+            lbdetails.Text = ""
         Else
 
             lbnum.Text = mylst(lst.SelectedIndex).no

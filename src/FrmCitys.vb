@@ -95,7 +95,8 @@ Public Class FrmCitys
         For i = 0 To lsmohafaza.Count - 1
             str = str & lsmohafaza(i).id.ToString & " - " & lsmohafaza(i).thename & Environment.NewLine
         Next
-        Dim moh = lsmohafaza.Find(Function(m) m.id = Val(InputBox(str, "تعديل")))
+        Dim id As Integer = Val(InputBox(str, "تعديل"))
+        Dim moh = lsmohafaza.Find(Function(m) m.id = id)
         If moh Is Nothing Then Return
         rw($"Update citys set mohid = {moh.id}, mohname = '{sqltx(moh.thename.Trim)}' where id = {mylst(lst.SelectedIndex).id}")
         getinfo()

@@ -236,7 +236,7 @@ Public Class FrmMissionsMidy
             Dim tmp As String = $"Delete from allof where gid = '{oldgid}'"
 
             rw(tmp)
-            tmp = $"Delete * from pathes where gid = '{oldgid}'"
+            tmp = $"Delete from pathes where gid = '{oldgid}'"
             rw(tmp)
             If saver() = True Then
                 Me.Close()

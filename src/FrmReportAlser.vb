@@ -80,6 +80,11 @@ Public Class FrmReportAlser
             FrmMissionsMidy.idd = Val(dgv.Item(6, e.RowIndex).Value)
             If e.ColumnIndex = 7 Then FrmMissionsMidy.caser = "تعديل" : f(FrmMissionsMidy)
             If e.ColumnIndex = 8 Then FrmMissionsMidy.caser = "تكرار" : f(FrmMissionsMidy)
+            If e.ColumnIndex = 9 Then
+                If MsgBox("متأكد من حذف هذه المهمة ؟؟", MsgBoxStyle.YesNo, "حذف مهمة") = vbNo Then Exit Sub
+                ConnectToHtmlServer.rw(String.Format("Delete from allof where id = {0}", Val(dgv.Item(6, e.RowIndex).Value)))
+                filer()
+            End If
         End If
     End Sub
 

@@ -135,13 +135,13 @@ Public Class FrmReportRehlat
         If ch1.Checked = True And ch2.Checked = False Then
             ' Single quotes are doubled so that names containing an apostrophe stay inside the SQL
             ' literal. The date is sent without a time, so the whole chosen day is included.
-            sql = String.Format("Select *,(Select fname + ' ' + fname + ' ' + lname from drivers where drivers.id = info.driver) as 'dname' ,(Select mob1 from drivers where drivers.id = info.driver) as 'dphone' from info where mohon ='{0}' And cityon = '{1}' And thedate >= '{2}'   ", cmbm1.Text.Trim.Replace("'", "''"), cmbc1.Text.Trim.Replace("'", "''"), Format(dtf.Value, "yyyy-MM-dd"))
+            sql = String.Format("Select *,(Select fname + ' ' + fath + ' ' + lname from drivers where drivers.id = info.driver) as 'dname' ,(Select mob1 from drivers where drivers.id = info.driver) as 'dphone' from info where mohon ='{0}' And cityon = '{1}' And thedate >= '{2}'   ", cmbm1.Text.Trim.Replace("'", "''"), cmbc1.Text.Trim.Replace("'", "''"), Format(dtf.Value, "yyyy-MM-dd"))
         End If
         If ch1.Checked = False And ch2.Checked = True Then
-            sql = String.Format("Select *,(Select fname + ' ' + fname + ' ' + lname from drivers where drivers.id = info.driver) as 'dname' ,(Select mob1 from drivers where drivers.id = info.driver) as 'dphone' from info where mohof ='{0}' And cityof = '{1}' And thedate >= '{2}'   ", cmbm2.Text.Trim.Replace("'", "''"), cmbc2.Text.Trim.Replace("'", "''"), Format(dtf.Value, "yyyy-MM-dd"))
+            sql = String.Format("Select *,(Select fname + ' ' + fath + ' ' + lname from drivers where drivers.id = info.driver) as 'dname' ,(Select mob1 from drivers where drivers.id = info.driver) as 'dphone' from info where mohof ='{0}' And cityof = '{1}' And thedate >= '{2}'   ", cmbm2.Text.Trim.Replace("'", "''"), cmbc2.Text.Trim.Replace("'", "''"), Format(dtf.Value, "yyyy-MM-dd"))
         End If
         If ch1.Checked = True And ch2.Checked = True Then
-            sql = String.Format("Select *,(Select fname + ' ' + fname + ' ' + lname from drivers where drivers.id = info.driver) as 'dname' ,(Select mob1 from drivers where drivers.id = info.driver) as 'dphone' from info where mohon ='{0}' And cityon = '{1}' And mohof ='{2}' And cityof = '{3}' And thedate >= '{4}'   ", cmbm1.Text.Trim.Replace("'", "''"), cmbc1.Text.Trim.Replace("'", "''"), cmbm2.Text.Trim.Replace("'", "''"), cmbc2.Text.Trim.Replace("'", "''"), Format(dtf.Value, "yyyy-MM-dd"))
+            sql = String.Format("Select *,(Select fname + ' ' + fath + ' ' + lname from drivers where drivers.id = info.driver) as 'dname' ,(Select mob1 from drivers where drivers.id = info.driver) as 'dphone' from info where mohon ='{0}' And cityon = '{1}' And mohof ='{2}' And cityof = '{3}' And thedate >= '{4}'   ", cmbm1.Text.Trim.Replace("'", "''"), cmbc1.Text.Trim.Replace("'", "''"), cmbm2.Text.Trim.Replace("'", "''"), cmbc2.Text.Trim.Replace("'", "''"), Format(dtf.Value, "yyyy-MM-dd"))
         End If
 
         ' With neither group checked, the grid is already cleared but lbquant keeps its old count.

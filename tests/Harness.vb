@@ -74,8 +74,10 @@ Friend Module UI
     End Sub
 
     Private Sub ticker_Tick(sender As Object, e As EventArgs) Handles ticker.Tick
+        ' While the program waits for the gateway, the dialog under it has not finished loading.
+        If Application.OpenForms.Cast(Of Form).Any(Function(w) w.Visible AndAlso (TypeOf w Is Missions.Waiter OrElse TypeOf w Is Missions.imgwaiter)) Then Return
         For Each frm In Application.OpenForms.Cast(Of Form).ToList()
-            If Not frm.Visible OrElse Not frm.Modal OrElse handled.Contains(frm) OrElse TypeOf frm Is Missions.Waiter OrElse TypeOf frm Is Missions.imgwaiter Then Continue For
+            If Not frm.Visible OrElse Not frm.Modal OrElse handled.Contains(frm) Then Continue For
             handled.Add(frm)
             Dim a As Object = If(Answers.Count > 0, Answers.Dequeue(), "OK")
             If frm.GetType().Name = "MessageBoxForm" Then
@@ -132,6 +134,33 @@ Friend Module UI
         Dim m = GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance)
         m.Invoke(dgv, {New DataGridViewCellEventArgs(col, row)})
     End Sub
+
+    ''' <summary>
+    ''' Selects the first bound item of a list or combo box that matches.
+    ''' </summary>
+    Public Sub Pick(Of T)(ctrl As ListControl, match As Func(Of T, Boolean))
+        Dim items = CType(ctrl.DataSource, IList).Cast(Of T)().ToList()
+        Dim index = items.FindIndex(Function(x) match(x))
+        Assert.GreaterOrEqual(index, 0, "no such item in " & ctrl.Name)
+        ctrl.SelectedIndex = index
+    End Sub
+
+    ''' <summary>
+    ''' Reloads the shared lists the way the main window loads them at its start.
+    ''' </summary>
+    Public Sub ReloadLists()
+        Forms.FrmBasic.GetType().GetMethod("getalllists", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Forms.FrmBasic, Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' An answer that works a dialog form of the program once its Shown has run.
+    ''' </summary>
+    Public Function Work(Of T As Form)(act As Action(Of T)) As Action(Of Form)
+        Return Sub(frm)
+                   Pump()
+                   act(CType(frm, T))
+               End Sub
+    End Function
 
     ''' <summary>
     ''' Logs in as the first user, the way the program starts.

@@ -5,6 +5,7 @@ Public Class LoginTests
     Public Sub FirstUserOpensMainWindowWithTheLists()
         Dim province = Unique("moh")
         Sql($"insert into mohafaza (thename) values ('{province}')")
+        If Forms.FrmBasic.Visible Then Forms.FrmBasic.Close()
         Login()
         Assert.IsTrue(Forms.FrmBasic.Visible)
         Assert.AreEqual(0, userlvl)
