@@ -21,7 +21,7 @@ Public Class FrmCars
         Me.WindowState = FormWindowState.Minimized
     End Sub
     Public Sub getinfo()
-        Dim mykindsstr As String = "Select * from cars where del = 0 order by kind "
+        Dim mykindsstr As String = "Select *, moror + ' ' + no  as 'allof' from cars where del = 0 order by kind "
         Dim myresult As String = rw(mykindsstr)
         publican.lstcars = JsonConvert.DeserializeObject(Of List(Of cars))(myresult)
         Dim kinds As New List(Of String)

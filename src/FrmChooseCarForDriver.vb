@@ -23,7 +23,7 @@ Public Class FrmChooseCarForDriver
 
     Private mylst As New List(Of cars)
     Public Sub getinfo()
-        Dim sq As String = "Select * from cars where del = 0 order by kind "
+        Dim sq As String = "Select *, moror + ' ' + no  as 'allof' from cars where del = 0 order by kind "
         ' Only cars with del = 0 are loaded, ordered by kind.
         publican.lstcars = Newtonsoft.Json.JsonConvert.DeserializeObject(Of List(Of cars))(ConnectToHtmlServer.rw(sq))
 

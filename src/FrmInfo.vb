@@ -55,7 +55,7 @@ Public Class FrmInfo
 
             If cmbmohon.SelectedIndex >= 0 Then
                 cmbcity1.DataSource = Nothing
-                city1.Clear()
+                city1 = New List(Of citys)
                 For I = 0 To publican.lstcitys.Count - 1
                     If publican.lstcitys(I).mohid = cmbmohon.SelectedValue Then
                         city1.Add(New citys With {.id = publican.lstcitys(I).id, .thename = publican.lstcitys(I).thename, .mohid = publican.lstcitys(I).mohid})
@@ -75,7 +75,7 @@ Public Class FrmInfo
 
             If cmbmohexpire.SelectedIndex >= 0 Then
                 cmbcity2.DataSource = Nothing
-                city2.Clear()
+                city2 = New List(Of citys)
                 For I = 0 To publican.lstcitys.Count - 1
                     If publican.lstcitys(I).mohid = cmbmohexpire.SelectedValue Then
                         city2.Add(New citys With {.id = publican.lstcitys(I).id, .thename = publican.lstcitys(I).thename, .mohid = publican.lstcitys(I).mohid})

@@ -153,13 +153,34 @@ Friend Module UI
     End Sub
 
     ''' <summary>
-    ''' An answer that works a dialog form of the program once its Shown has run.
+    ''' An answer that works a dialog form of the program from the dialog's own message loop, so
+    ''' that the message boxes it shows are answered too.
     ''' </summary>
     Public Function Work(Of T As Form)(act As Action(Of T)) As Action(Of Form)
-        Return Sub(frm)
-                   Pump()
-                   act(CType(frm, T))
-               End Sub
+        Return Sub(frm) frm.BeginInvoke(New MethodInvoker(Sub()
+                                                              Try
+                                                                  act(CType(frm, T))
+                                                              Catch ex As Exception
+                                                                  Console.WriteLine(ex)
+                                                                  frm.Close()
+                                                              End Try
+                                                          End Sub))
+    End Function
+
+    ''' <summary>
+    ''' The rows of the report window the report library opened last, closing it; and the CSV file
+    ''' the program wrote for it next to itself.
+    ''' </summary>
+    Public Function ReportRows() As List(Of String())
+        Dim win = Application.OpenForms.Cast(Of Form)().Last(Function(w) w.Name = "ReportWindow")
+        Dim grid = CType(win.Controls("grid"), DataGridView)
+        Dim result = grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells.Cast(Of DataGridViewCell)().Select(Function(c) CStr(c.Value)).ToArray()).ToList()
+        win.Close()
+        Return result
+    End Function
+
+    Public Function ProgramFile(name As String) As String
+        Return Path.Combine(Missions.My.MyProject.Application.Info.DirectoryPath, name)
     End Function
 
     ''' <summary>

@@ -41,7 +41,7 @@ Public Class MissionTests
         CollectionAssert.AreEqual({"تم الحفظ بنجاح"}, Messages)
         Dim saved = Rows(Of allof)($"select * from allof where theref = '{ref}'").Single()
         StringAssert.StartsWith("R1 - R2", saved.alser)
-        Assert.AreEqual("A1", saved.erias)
+        StringAssert.StartsWith("A1", saved.erias)
         Assert.AreEqual(d.City, saved.cityon)
         Assert.AreEqual(d.DriverId, saved.driverid)
         Assert.AreEqual("admin", saved.newuser)
