@@ -52,7 +52,10 @@ Friend Module UI
     ''' The texts of the message boxes shown since the last Answer call.
     ''' </summary>
     Public ReadOnly Messages As New List(Of String)
-    Private WithEvents ticker As Timer
+    ''' <summary>
+    ''' A window timer ticks on the thread that made it, so each test thread gets its own.
+    ''' </summary>
+    <ThreadStatic> Private ticker As Timer
     Private ReadOnly handled As New HashSet(Of Form)
 
     ''' <summary>
@@ -69,11 +72,12 @@ Friend Module UI
         Next
         If ticker Is Nothing Then
             ticker = New Timer With {.Interval = 30}
+            AddHandler ticker.Tick, AddressOf ticker_Tick
             ticker.Start()
         End If
     End Sub
 
-    Private Sub ticker_Tick(sender As Object, e As EventArgs) Handles ticker.Tick
+    Private Sub ticker_Tick(sender As Object, e As EventArgs)
         ' While the program waits for the gateway, the dialog under it has not finished loading.
         If Application.OpenForms.Cast(Of Form).Any(Function(w) w.Visible AndAlso (TypeOf w Is Missions.Waiter OrElse TypeOf w Is Missions.imgwaiter)) Then Return
         For Each frm In Application.OpenForms.Cast(Of Form).ToList()
@@ -181,6 +185,13 @@ Friend Module UI
 
     Public Function ProgramFile(name As String) As String
         Return Path.Combine(Missions.My.MyProject.Application.Info.DirectoryPath, name)
+    End Function
+
+    ''' <summary>
+    ''' The texts of one column of a grid.
+    ''' </summary>
+    Public Function Column(dgv As DataGridView, col As Integer) As List(Of String)
+        Return dgv.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(col).Value)).ToList()
     End Function
 
     ''' <summary>
