@@ -83,6 +83,7 @@ Friend Module UI
         For Each frm In Application.OpenForms.Cast(Of Form).ToList()
             If Not frm.Visible OrElse Not frm.Modal OrElse handled.Contains(frm) Then Continue For
             handled.Add(frm)
+            AddHandler frm.VisibleChanged, AddressOf Unhandle
             Dim a As Object = If(Answers.Count > 0, Answers.Dequeue(), "OK")
             If frm.GetType().Name = "MessageBoxForm" Then
                 Messages.Add(CStr(frm.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm)))
@@ -94,6 +95,16 @@ Friend Module UI
                 frm.DialogResult = DialogResult.OK
             End If
         Next
+    End Sub
+
+    ''' <summary>
+    ''' A dialog of the program that closed is hidden, not disposed, and may be shown again.
+    ''' </summary>
+    Private Sub Unhandle(sender As Object, e As EventArgs)
+        Dim frm = CType(sender, Form)
+        If frm.Visible Then Return
+        handled.Remove(frm)
+        RemoveHandler frm.VisibleChanged, AddressOf Unhandle
     End Sub
 
     ''' <summary>

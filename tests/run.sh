@@ -10,7 +10,7 @@ fi
 dotnet build tests/Missions.Tests.vbproj
 cd tests/bin/Debug/net48
 set +e
-MONO_IOMAP=all LANG=ar_SY.UTF-8 timeout 2400 xvfb-run -a mono "${NUGET_PACKAGES:-$HOME/.nuget/packages}/nunit.consolerunner/3.16.3/tools/nunit3-console.exe" Missions.Tests.dll --noresult --labels=Before --workers=1 > console.log 2>&1
+MONO_IOMAP=all LANG=ar_SY.UTF-8 timeout -k 10 2400 xvfb-run -a mono "${NUGET_PACKAGES:-$HOME/.nuget/packages}/nunit.consolerunner/3.16.3/tools/nunit3-console.exe" Missions.Tests.dll --noresult --labels=Before --workers=1 > console.log 2>&1
 code=$?
 cat console.log
 summary=$(grep -m1 "Test Count:" console.log)
