@@ -5,10 +5,17 @@ Public Class Waiter
     Public q As String
     Private Async Sub Waiter_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
         Try
-            httpresu = Await qu(q)
+            httpresu = Await ask()
         Catch ex As Exception
             httpresu = ex.Message
         End Try
         Me.Close()
     End Sub
+
+    ''' <summary>
+    ''' The gateway's answer this dialog waits for.
+    ''' </summary>
+    Protected Overridable Function ask() As Task(Of String)
+        Return qu(q)
+    End Function
 End Class

@@ -3,15 +3,11 @@
 ''' closes.
 ''' </summary>
 Public Class imgwaiter
-    Public q As String
+    Inherits Waiter
     Public img As Image
     Public drvORmission As String
-    Private Async Sub imgwaiter_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
-        Try
-            httpresu = Await uploadimage(q, img, drvORmission)
-        Catch ex As Exception
-            httpresu = ex.Message
-        End Try
-        Me.Close()
-    End Sub
+
+    Protected Overrides Function ask() As Task(Of String)
+        Return uploadimage(q, img, drvORmission)
+    End Function
 End Class

@@ -79,7 +79,7 @@ Friend Module UI
 
     Private Sub ticker_Tick(sender As Object, e As EventArgs)
         ' While the program waits for the gateway, the dialog under it has not finished loading.
-        If Application.OpenForms.Cast(Of Form).Any(Function(w) w.Visible AndAlso (TypeOf w Is Missions.Waiter OrElse TypeOf w Is Missions.imgwaiter)) Then Return
+        If Application.OpenForms.Cast(Of Form).Any(Function(w) w.Visible AndAlso (TypeOf w Is Missions.Waiter)) Then Return
         For Each frm In Application.OpenForms.Cast(Of Form).ToList()
             If Not frm.Visible OrElse Not frm.Modal OrElse handled.Contains(frm) Then Continue For
             handled.Add(frm)

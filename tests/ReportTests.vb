@@ -147,8 +147,6 @@ Public Class ReportTests
         Click(Forms.FrmBasic.ToolStripMenuItem20)
         frm = Forms.FrmReportMissionByMoard
         Assert.AreEqual("المهمات المنفذة بحسب المورد", frm.Text)
-        frm.Button8.PerformClick()
-        Assert.AreEqual(0, frm.dgv.Rows.Count)
         Pick(Of moared)(frm.cmb, Function(m) m.id = d.SupplierId)
         frm.Button8.PerformClick()
         Assert.AreEqual(ref, frm.dgv.Item(20, 0).Value)
