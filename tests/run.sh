@@ -5,7 +5,7 @@ set -e
 cd "$(dirname "$0")/.."
 if ! command -v mono >/dev/null || ! command -v xvfb-run >/dev/null || [ ! -f /usr/lib/mono/4.5/Mono.Data.Sqlite.dll ]; then
   apt-get update
-  apt-get install -y mono-complete xvfb
+  DEBIAN_FRONTEND=noninteractive apt-get install -y mono-complete xvfb
 fi
 dotnet build tests/Missions.Tests.vbproj
 cd tests/bin/Debug/net48
