@@ -90,7 +90,7 @@ Public Class FrmReportRehlat
                 cmbc2.DataSource = Nothing
                 Exit Sub
             End If
-            If city2.Count > 0 Then city2.Clear()
+            city2 = New List(Of citys)
 
             For index As Integer = 0 To publican.lstcitys.Count - 1
 
@@ -99,8 +99,7 @@ Public Class FrmReportRehlat
                 End If
             Next
 
-            ' city2 is the same instance every time, so DataSource is cleared first to make the
-            ' combo rebind to the new contents.
+            ' city2 is a new list every time, so the combo binds afresh to the province's cities.
             cmbc2.DataSource = Nothing
             cmbc2.DataSource = city2
             cmbc2.DisplayMember = "thename"
@@ -113,7 +112,7 @@ Public Class FrmReportRehlat
                 cmbc1.DataSource = Nothing
                 Exit Sub
             End If
-            If city1.Count > 0 Then city1.Clear()
+            city1 = New List(Of citys)
 
             For index As Integer = 0 To publican.lstcitys.Count - 1
 

@@ -67,6 +67,7 @@ Friend Module UI
 
     Public Sub Answer(ParamArray answersin As Object())
         Messages.Clear()
+        Answers.Clear()
         For Each a In answersin
             Answers.Enqueue(a)
         Next
@@ -82,17 +83,22 @@ Friend Module UI
         If Application.OpenForms.Cast(Of Form).Any(Function(w) w.Visible AndAlso (TypeOf w Is Missions.Waiter)) Then Return
         For Each frm In Application.OpenForms.Cast(Of Form).ToList()
             If Not frm.Visible OrElse Not frm.Modal OrElse handled.Contains(frm) Then Continue For
+            Dim isbox = frm.GetType().Name = "MessageBoxForm"
+            Dim isinput = frm.GetType() Is GetType(Form)
+            Dim a As Object = If(Answers.Count > 0, Answers.Peek(), Nothing)
+            ' A dialog form of the program waits for the action that works it.
+            If Not isbox AndAlso Not isinput AndAlso Not TypeOf a Is Action(Of Form) Then Continue For
+            If a IsNot Nothing Then Answers.Dequeue()
             handled.Add(frm)
             AddHandler frm.VisibleChanged, AddressOf Unhandle
-            Dim a As Object = If(Answers.Count > 0, Answers.Dequeue(), "OK")
-            If frm.GetType().Name = "MessageBoxForm" Then
+            If isbox Then
                 Messages.Add(CStr(frm.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm)))
-                frm.DialogResult = [Enum].Parse(GetType(DialogResult), CStr(a))
-            ElseIf TypeOf a Is Action(Of Form) Then
-                CType(a, Action(Of Form))(frm)
-            Else
-                frm.Controls.OfType(Of TextBox)().First().Text = CStr(a)
+                frm.DialogResult = [Enum].Parse(GetType(DialogResult), CStr(If(a, "OK")))
+            ElseIf isinput Then
+                frm.Controls.OfType(Of TextBox)().First().Text = CStr(If(a, ""))
                 frm.DialogResult = DialogResult.OK
+            Else
+                CType(a, Action(Of Form))(frm)
             End If
         Next
     End Sub

@@ -49,6 +49,10 @@ Public Class TripTests
         Trip(d)
         Dim frm = Open(Forms.FrmReportRehlat)
         frm.ch2.Checked = False
+        Sql($"insert into citys (thename, mohid) select 'zz' || thename, mohid from citys where thename = '{d.City2}'")
+        ReloadLists()
+        Pick(Of mohafaza)(frm.cmbm1, Function(m) m.thename = d.Province2)
+        Pick(Of citys)(frm.cmbc1, Function(c) c.thename = "zz" & d.City2)
         Pick(Of mohafaza)(frm.cmbm1, Function(m) m.thename = d.Province)
         Pick(Of citys)(frm.cmbc1, Function(c) c.thename = d.City)
         frm.Button8.PerformClick()
