@@ -225,9 +225,9 @@ Public Class FrmCars
             lst.DataSource = Nothing
             Exit Sub
         End If
-        ' mylst is emptied before the starter check, so during the first load the list ends up
-        ' empty and unbound.
-        mylst.Clear()
+        ' mylst is replaced by an empty list before the starter check, so during the first load the
+        ' list ends up empty and unbound.
+        mylst = New List(Of cars)
         If starter = False Then Exit Sub
         lst.DataSource = Nothing
         For i As Integer = 0 To publican.lstcars.Count - 1

@@ -92,7 +92,7 @@ Public Class FrmChooseCarForDriver
             Exit Sub
         End If
 
-        mylst.Clear()
+        mylst = New List(Of cars)
         If starter Then
             lst.DataSource = Nothing
 

@@ -101,6 +101,31 @@ Public Class EntityTests
     End Sub
 
     <Test>
+    Public Sub CarListsFollowTheKindFromASecondCar()
+        Dim two = Unique("kind"), one = Unique("kind")
+        Dim nos = {Unique("no"), Unique("no"), Unique("no")}
+        Sql($"insert into cars (no, moror, kind, modl) values ('{nos(0)}', 'Hama', '{two}', 'M1'), ('{nos(1)}', 'Hama', '{two}', 'M2'), ('{nos(2)}', 'Hama', '{one}', 'M3')")
+        Dim frm = Open(Forms.FrmCars)
+        frm.cmbkinds.SelectedItem = two
+        Pick(Of cars)(frm.lst, Function(c) c.no = nos(1))
+        frm.cmbkinds.SelectedItem = one
+        Assert.AreEqual(nos(2), frm.lbnum.Text)
+        frm.Close()
+        Dim drivers = Open(Forms.FrmDrivers)
+        drivers.Button7.PerformClick()
+        For Each choice In {(two, nos(1)), (one, nos(2))}
+            Answer(Work(Of FrmChooseCarForDriver)(Sub(dlg)
+                                                      dlg.cmbkinds.SelectedItem = choice.Item1
+                                                      Pick(Of cars)(dlg.lst, Function(c) c.no = choice.Item2)
+                                                      dlg.Button8.PerformClick()
+                                                  End Sub))
+            drivers.Button23.PerformClick()
+            StringAssert.EndsWith(choice.Item2, drivers.lbcarkind.Text)
+        Next
+        drivers.Close()
+    End Sub
+
+    <Test>
     Public Sub DriversWithPictureOwnerAndCar()
         Dim owner = Unique("own")
         Sql($"insert into malek (fname, lname) values ('{owner}', 'O')")
