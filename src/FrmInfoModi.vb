@@ -22,8 +22,11 @@ Public Class FrmInfoModi
         loader()
         ' Cities are filled only after this flag is set, so binding the province lists in loader
         ' does not build city lists. getoldinfo must run after it, so that setting a province
-        ' fills its cities before the city text is matched.
+        ' fills its cities before the city text is matched. Binding already chose the first
+        ' province, so its cities are filled here, as setting it again raises no change.
         starter = True
+        cmbmohon_SelectedIndexChanged(cmbmohon, EventArgs.Empty)
+        cmbmohexpire_SelectedIndexChanged(cmbmohexpire, EventArgs.Empty)
         getoldinfo()
     End Sub
     Private Sub loader()
@@ -195,16 +198,16 @@ Public Class FrmInfoModi
         cmbmohexpire.Text = lst(0).mohof
         cmbcity2.Text = lst(0).cityof
         txjeha2.Text = lst(0).jihaof
-        cmbcar.Text = lst(0).car
         cmbmoard.Text = lst(0).moard
 
-        ' Setting the driver last fires the driver handler when the selection changes. That
-        ' handler replaces the saved car with the driver's own car.
+        ' Setting the driver fires the driver handler when the selection changes. That handler
+        ' puts the driver's own car in cmbcar, so the saved car is set after it.
         For i = 0 To publican.lstdrivers.Count - 1 Step 1
             If lst(0).driver = publican.lstdrivers(i).id Then
                 cmbdriver.Text = publican.lstdrivers(i).fullname
                 Exit For
             End If
         Next
+        cmbcar.Text = lst(0).car
     End Sub
 End Class

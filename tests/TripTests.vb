@@ -75,24 +75,34 @@ Public Class TripTests
     Public Sub EditingFromAllTripsRefreshesItsGrid()
         Dim d As New Data
         Dim id = Trip(d)
+        ' The trip starts and ends in the first province of the lists, and keeps a car that is not
+        ' its driver's; its driver is not the first in the list.
+        Dim first = lsmohafaza(0).thename, city = Unique("c"), car = Unique("n")
+        Sql($"insert into drivers (fname, lname) values ('{Unique("0")}', 'L')")
+        Sql($"insert into citys (thename, mohid) values ('{city}', {lsmohafaza(0).id})")
+        Sql($"insert into cars (no, moror, kind, modl) values ('{car}', 'Homs', '{d.CarKind}', 'M2')")
+        ReloadLists()
+        Sql($"update info set mohon = '{first}', cityon = '{city}', mohof = '{first}', cityof = '{city}', car = 'Homs {car}' where id = {id}")
         Dim frm = Open(Forms.FrmAllReportRehlat)
         frm.Button8.PerformClick()
         Dim row = frm.dgv.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells(11).Value = id).Index
         Assert.AreEqual(d.Driver & " Fath Last", frm.dgv.Item(1, row).Value)
         Dim shown = ""
         Answer(Work(Of FrmInfoModi)(Sub(dlg)
-                                        shown = dlg.cmbcity2.Text
+                                        shown = $"{dlg.cmbcity1.Text}|{dlg.cmbcity2.Text}|{dlg.cmbcar.Text}"
                                         dlg.txjeha2.Text = "Edited"
                                         dlg.Button8.PerformClick()
+                                        If dlg.Visible Then dlg.Close()
                                     End Sub), "OK")
         ClickCell(frm.dgv, 13, row)
-        Assert.AreEqual(d.City2, shown)
+        Assert.AreEqual($"{city}|{city}|Homs {car}", shown)
         CollectionAssert.AreEqual({"تم التعديل بنجاح"}, Messages)
-        Assert.AreEqual("Edited", Rows(Of info)($"select * from info where id = {id}").Single().jihaof)
+        Dim saved = Rows(Of info)($"select * from info where id = {id}").Single()
+        Assert.AreEqual({"Edited", city, city, "Homs " & car}, {saved.jihaof, saved.cityon, saved.cityof, saved.car})
         row = frm.dgv.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells(11).Value = id).Index
         Assert.AreEqual("Edited", frm.dgv.Item(9, row).Value)
         frm.Button2.PerformClick()
-        Assert.IsTrue(ReportRows().Any(Function(r) r(1) = $"Edited - {d.City2} - {d.Province2}"))
+        Assert.IsTrue(ReportRows().Any(Function(r) r(1) = $"Edited - {city} - {first}"))
         Answer("Yes")
         ClickCell(frm.dgv, 12, row)
         Assert.IsEmpty(Rows(Of info)($"select * from info where id = {id}"))
