@@ -113,7 +113,7 @@ Public Class FrmMissions
     End Sub
 
     Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
-        If dgv.Rows.Count = 0 Then
+        If dgv.Rows.Count - 1 = 0 Then
             MsgBox("يجب اضافة خطوط السير", MsgBoxStyle.Exclamation, "حفظ")
             Return
         End If

@@ -159,7 +159,7 @@ Public Class FrmMissionsMidy
     Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
 
 
-        If dgv.Rows.Count = 0 Then
+        If dgv.Rows.Count - 1 = 0 Then
             MsgBox("يجب اضافة خطوط السير", vbExclamation, "حفظ")
             Exit Sub
         End If

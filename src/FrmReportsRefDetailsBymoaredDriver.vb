@@ -90,7 +90,7 @@ Public Class FrmReportsRefDetailsBymoaredDriver
             dgv.Item(8, u).Value = ls11.Item(i).help
             dgv.Item(9, u).Value = ls11.Item(i).quant
             dgv.Item(10, u).Value = ls11.Item(i).oname
-            dgv.Item(11, u).Value = ls11.Item(i).moaredid
+            dgv.Item(11, u).Value = ls11.Item(i).jehaexpire
             dgv.Item(12, u).Value = ls11.Item(i).erias
             Dim sto As String = "تم التنفيذ"
             If ls11.Item(i).done = 0 Then

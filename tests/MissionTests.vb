@@ -56,6 +56,7 @@ Public Class MissionTests
         Dim d As New Data
         Dim frm = Open(Forms.FrmMissions)
         Dim steps As New List(Of Action) From {
+            Sub() Cell(frm.dgv, "R1"),
             Sub() Pick(Of mohafaza)(frm.cmbmohon, Function(m) m.thename = d.Province),
             Sub() Pick(Of citys)(frm.cmbcity1, Function(c) c.thename = d.City),
             Sub() frm.txjiha1.Text = "J1",
@@ -78,7 +79,7 @@ Public Class MissionTests
         Answer("OK")
         frm.Button8.PerformClick()
         shown.AddRange(Messages)
-        CollectionAssert.AreEqual({"يجب اختيار محافظة الانطلاق", "يجب اختيار مدينة الانطلاق", "يجب اختيار جهة الانطلاق", "يجب اختيار محافظة الوصول", "يجب اختيار مدينة الوصول", "يجب اختيار جهة الوصول", "يجب اختيار السائق", "يجب اختيار الجهة المستلمة", "يجب اختيار المورد", "يجب كتابة نوع المساعدات", "يجب كتابة الكميات و الأوزان", "يجب كتابة مناطق التوزيع", "يجب كتابة رقم المرجعية"}, shown)
+        CollectionAssert.AreEqual({"يجب اضافة خطوط السير", "يجب اختيار محافظة الانطلاق", "يجب اختيار مدينة الانطلاق", "يجب اختيار جهة الانطلاق", "يجب اختيار محافظة الوصول", "يجب اختيار مدينة الوصول", "يجب اختيار جهة الوصول", "يجب اختيار السائق", "يجب اختيار الجهة المستلمة", "يجب اختيار المورد", "يجب كتابة نوع المساعدات", "يجب كتابة الكميات و الأوزان", "يجب كتابة مناطق التوزيع", "يجب كتابة رقم المرجعية"}, shown)
         Assert.IsEmpty(Rows(Of allof)($"select * from allof where driverid = {d.DriverId}"))
         frm.Close()
     End Sub
@@ -116,6 +117,24 @@ Public Class MissionTests
         Assert.AreEqual(d.City2, m.cityexpire)
         Assert.IsEmpty(Rows(Of pathes)($"select * from pathes where gid = '{oldgid}'"))
         CollectionAssert.AreEqual({"R1 pp", "R2 pp", "A1 ee"}, Rows(Of pathes)($"select * from pathes where gid = '{m.gid}' order by id").Select(Function(p) p.thename & " " & p.kind))
+    End Sub
+
+    <Test>
+    Public Sub EditWithoutRoutesIsRefused()
+        Dim d As New Data
+        Dim ref = Unique("ref")
+        Dim id = d.Mission(ref)
+        ClickCell(Find(ref).dgv, 7, 0)
+        Pump()
+        Dim frm = Forms.FrmMissionsMidy
+        frm.dgv.Rows.RemoveAt(0)
+        frm.dgv.Rows.RemoveAt(0)
+        frm.txhelps.Text = "rice"
+        Answer("OK")
+        frm.Button8.PerformClick()
+        CollectionAssert.AreEqual({"يجب اضافة خطوط السير"}, Messages)
+        Assert.AreEqual("flour", Rows(Of allof)($"select * from allof where id = {id}").Single().help)
+        frm.Close()
     End Sub
 
     <Test>

@@ -27,6 +27,7 @@ Public Class ReportTests
         frm.Button8.PerformClick()
         Assert.AreEqual("1", frm.lbcount.Text)
         Assert.AreEqual(d.Driver & " Fath Last", frm.dgv.Item(0, 0).Value)
+        Assert.AreEqual("J2", frm.dgv.Item(11, 0).Value)
         ClickCell(frm.dgv, 15, 0)
         Pump()
         Assert.AreEqual(id, Forms.FrmMissionsMidy.idd)
