@@ -175,10 +175,16 @@ Friend Module UI
 
     ''' <summary>
     ''' An answer that works a dialog form of the program from the dialog's own message loop, so
-    ''' that the message boxes it shows are answered too.
+    ''' that the message boxes it shows are answered too. While the dialog's Shown handler still
+    ''' waits for the gateway in a nested loop, the work is put off.
     ''' </summary>
     Public Function Work(Of T As Form)(act As Action(Of T)) As Action(Of Form)
-        Return Sub(frm) frm.BeginInvoke(New MethodInvoker(Sub()
+        Dim run As Action(Of Form) = Nothing
+        run = Sub(frm) frm.BeginInvoke(New MethodInvoker(Sub()
+                                                              If New StackTrace().GetFrames().Any(Function(f) f.GetMethod().Name.EndsWith("_Shown") AndAlso f.GetMethod().DeclaringType.IsInstanceOfType(frm)) Then
+                                                                  run(frm)
+                                                                  Return
+                                                              End If
                                                               Try
                                                                   act(CType(frm, T))
                                                               Catch ex As Exception
@@ -186,6 +192,7 @@ Friend Module UI
                                                                   frm.Close()
                                                               End Try
                                                           End Sub))
+        Return run
     End Function
 
     ''' <summary>
