@@ -81,8 +81,11 @@ Friend Module UI
     Private Sub ticker_Tick(sender As Object, e As EventArgs)
         ' While the program waits for the gateway, the dialog under it has not finished loading.
         If Application.OpenForms.Cast(Of Form).Any(Function(w) w.Visible AndAlso (TypeOf w Is Missions.Waiter)) Then Return
+        ' Nor has a dialog whose Shown handler this tick runs inside, waiting in a nested loop.
+        Dim loading = New StackTrace().GetFrames().Select(Function(f) f.GetMethod()).Where(Function(m) m.Name.EndsWith("_Shown")).ToList()
         For Each frm In Application.OpenForms.Cast(Of Form).ToList()
             If Not frm.Visible OrElse Not frm.Modal OrElse handled.Contains(frm) Then Continue For
+            If loading.Any(Function(m) m.DeclaringType.IsInstanceOfType(frm)) Then Continue For
             Dim isbox = frm.GetType().Name = "MessageBoxForm"
             Dim isinput = frm.GetType() Is GetType(Form)
             Dim a As Object = If(Answers.Count > 0, Answers.Peek(), Nothing)
@@ -175,16 +178,10 @@ Friend Module UI
 
     ''' <summary>
     ''' An answer that works a dialog form of the program from the dialog's own message loop, so
-    ''' that the message boxes it shows are answered too. While the dialog's Shown handler still
-    ''' waits for the gateway in a nested loop, the work is put off.
+    ''' that the message boxes it shows are answered too.
     ''' </summary>
     Public Function Work(Of T As Form)(act As Action(Of T)) As Action(Of Form)
-        Dim run As Action(Of Form) = Nothing
-        run = Sub(frm) frm.BeginInvoke(New MethodInvoker(Sub()
-                                                              If New StackTrace().GetFrames().Any(Function(f) f.GetMethod().Name.EndsWith("_Shown") AndAlso f.GetMethod().DeclaringType.IsInstanceOfType(frm)) Then
-                                                                  run(frm)
-                                                                  Return
-                                                              End If
+        Return Sub(frm) frm.BeginInvoke(New MethodInvoker(Sub()
                                                               Try
                                                                   act(CType(frm, T))
                                                               Catch ex As Exception
@@ -192,7 +189,6 @@ Friend Module UI
                                                                   frm.Close()
                                                               End Try
                                                           End Sub))
-        Return run
     End Function
 
     ''' <summary>
