@@ -306,6 +306,11 @@ Public Class FrmMissions
         txnotes.Text = ""
         chbolisa.Checked = False
         chdone.Checked = False
+        ' Under Mono a bound box away from its first item moves to that item when set to -1,
+        ' so each is set to -1 again, which from the first item leaves it blank.
+        For Each c In {cmbmohon, cmbmohexpire, cmbdriver, cmbcar, cmbfrom, cmbmoared}
+            c.SelectedIndex = -1
+        Next
     End Sub
 
     ' doubles single quotes so a value stays inside its SQL string literal

@@ -564,6 +564,7 @@ Public Class FrmMissionsMidy
         For i As Integer = 0 To cmbdriver.Items.Count - 1
             cmbdriver.SelectedIndex = i
             If cmbdriver.SelectedValue = allof(0).driverid Then
+                lbphone.Text = lstdrivers(i).mob1
 
                 Exit For
             End If

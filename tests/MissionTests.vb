@@ -16,8 +16,22 @@ Public Class MissionTests
 
     <Test>
     Public Sub NewMissionWithRoutesAreasAndPicture()
-        Dim d As New Data
+        ' The first mission is of another driver, the second of the first driver in the list.
+        Dim first As New Data
+        Sql($"update drivers set fname = ' {first.Driver}' where id = {first.DriverId}")
+        Dim second As New Data
+        Assert.AreEqual(first.DriverId, lstdrivers(0).id)
         Dim frm = Open(Forms.FrmMissions)
+        ' A mission's GID is the time to the second when the form is cleared; a user takes longer
+        ' than that to fill one.
+        Threading.Thread.Sleep(1100)
+        SaveMission(frm, second)
+        CollectionAssert.AreEqual({-1, -1, -1, -1, -1, -1}, {frm.cmbmohon.SelectedIndex, frm.cmbmohexpire.SelectedIndex, frm.cmbdriver.SelectedIndex, frm.cmbcar.SelectedIndex, frm.cmbfrom.SelectedIndex, frm.cmbmoared.SelectedIndex})
+        SaveMission(frm, first)
+        frm.Close()
+    End Sub
+
+    Private Sub SaveMission(frm As FrmMissions, d As Data)
         Dim ref = Unique("ref")
         Cell(frm.dgv, "R1")
         Cell(frm.dgv, "R2")
@@ -44,11 +58,11 @@ Public Class MissionTests
         StringAssert.StartsWith("A1", saved.erias)
         Assert.AreEqual(d.City, saved.cityon)
         Assert.AreEqual(d.DriverId, saved.driverid)
+        Assert.AreEqual(d.CarId, saved.carid)
         Assert.AreEqual("admin", saved.newuser)
         CollectionAssert.AreEqual({"R1 pp", "R2 pp", "A1 ee"}, Rows(Of pathes)($"select * from pathes where gid = '{saved.gid}' order by id").Select(Function(p) p.thename & " " & p.kind))
         Assert.IsTrue(File.Exists(Path.Combine(Harness.Server.Folder, "missionimg", saved.id & ".jpg")))
         Assert.AreEqual("", frm.txref.Text)
-        frm.Close()
     End Sub
 
     <Test>
@@ -107,6 +121,7 @@ Public Class MissionTests
         Dim frm = Forms.FrmMissionsMidy
         Assert.AreEqual(d.City, frm.cmbcity1.Text)
         Assert.AreEqual(d.CarId, frm.cmbcar.SelectedValue)
+        Assert.AreEqual("0933", frm.lbphone.Text)
         Assert.AreEqual(2, frm.dgv.Rows.Count - 1)
         frm.txhelps.Text = "rice"
         Answer("OK")
