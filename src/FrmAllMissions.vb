@@ -37,8 +37,8 @@ Public Class FrmAllMissions
                 dgv.Item(3, lastrow).Value = allof(i).carno
                 dgv.Item(4, lastrow).Value = allof(i).jehaon
                 dgv.Item(5, lastrow).Value = allof(i).jehaexpire
-                Dim start As DateTime = Format(allof(i).dtstart, "dd/MM/yyyy")
-                Dim finish As DateTime = Format(allof(i).dtend, "dd/MM/yyyy")
+                Dim start As DateTime = allof(i).dtstart.Date
+                Dim finish As DateTime = allof(i).dtend.Date
                 dgv.Item(6, lastrow).Value = start
                 dgv.Item(7, lastrow).Value = finish
                 dgv.Item(8, lastrow).Value = allof(i).alser

@@ -46,13 +46,13 @@ Public Class FrmAllReportRehlat
     End Sub
     Sub informer()
         dgv.Rows.Clear()
+        lbquant.Text = "0"
         ' The date is sent as yyyy-MM-dd, so trips on or after the chosen day are listed, with the
         ' driver's three name parts joined by spaces.
         Dim q = String.Format("Select *,(Select fname + ' ' + fath + ' ' + lname from drivers where drivers.id = info.driver) as 'dname' ,(Select mob1 from drivers where drivers.id = info.driver) as 'dphone' from info where thedate >= '{0}'", Format(dtf.Value, "yyyy-MM-dd"))
         Dim b As String = rw(q)
         Dim info As New List(Of info)
         info = JsonConvert.DeserializeObject(Of List(Of info))(b)
-        ' On an empty result the grid stays cleared but lbquant keeps its previous count.
         If info.Count = 0 Then Exit Sub
         For i As Integer = 0 To info.Count - 1
             dgv.Rows.Add()

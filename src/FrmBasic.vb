@@ -18,11 +18,14 @@ Public Class FrmBasic
         Dim myAssemblyName = GetType(FrmBasic).Assembly.GetName()
         Dim verstring As String = $"{myAssemblyName.Version.Major}.{myAssemblyName.Version.Minor}"
         label1.Text = $"MISSIONS{Environment.NewLine }VER :{verstring}"
-        ' The backup folder on drive D is created at startup. CreateDirectory throws if that drive
-        ' is missing.
-        If System.IO.Directory.Exists("d:\Missions DB Backup") = False Then
-            System.IO.Directory.CreateDirectory("d:\Missions DB Backup")
-        End If
+        ' The backup folder on drive D is created at startup; without a writable drive D the main
+        ' window still opens.
+        Try
+            If System.IO.Directory.Exists("d:\Missions DB Backup") = False Then
+                System.IO.Directory.CreateDirectory("d:\Missions DB Backup")
+            End If
+        Catch ex As Exception
+        End Try
         Dim appfullname As String = My.Application.Info.DirectoryPath
         If appfullname.Trim.EndsWith("\") = False Then
             appfullname = appfullname & "\"

@@ -231,7 +231,7 @@ Public Class FrmCars
         If starter = False Then Exit Sub
         lst.DataSource = Nothing
         For i As Integer = 0 To publican.lstcars.Count - 1
-            If cmbkinds.Text.Trim = publican.lstcars(i).kind.Trim Then
+            If cmbkinds.Text.Trim = Trim(publican.lstcars(i).kind) Then
                 ' Copies each matching record and builds the display text from moror, a space,
                 ' then no. For example, moror "A" and no "12" give "A 12".
                 mylst.Add(New cars With {.id = publican.lstcars(i).id, .kind = publican.lstcars(i).kind, .colr = publican.lstcars(i).colr, .details = publican.lstcars(i).details, .modl = publican.lstcars(i).modl, .moror = publican.lstcars(i).moror, .no = publican.lstcars(i).no, .allof = publican.lstcars(i).allof, .moror_no = $"{publican.lstcars(i).moror} {publican.lstcars(i).no}"})

@@ -99,7 +99,7 @@ Public Class FrmChooseCarForDriver
             For i As Integer = 0 To publican.lstcars.Count - 1
                 ' Both sides are trimmed, so a kind stored with trailing spaces still matches its
                 ' entry.
-                If cmbkinds.Text.Trim = publican.lstcars.Item(i).kind.Trim Then
+                If cmbkinds.Text.Trim = Trim(publican.lstcars.Item(i).kind) Then
                     mylst.Add(New cars With {
                         .id = publican.lstcars.Item(i).id,
                         .kind = publican.lstcars.Item(i).kind,

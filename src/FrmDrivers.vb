@@ -119,8 +119,11 @@ Public Class FrmDrivers
                 Dim request As HttpWebRequest = HttpWebRequest.Create(url)
                 Try
 
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    pic.Image = Image.FromStream(response.GetResponseStream())
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim ms As New IO.MemoryStream
+                        response.GetResponseStream().CopyTo(ms)
+                        pic.Image = Image.FromStream(ms)
+                    End Using
                 Catch ex As Exception
                     If ex.Message.Contains("404") Then
                         pic.Image = My.Resources.ide
@@ -182,6 +185,8 @@ Public Class FrmDrivers
         txnotes.Text = ""
         cmb.SelectedIndex = 0
         newpic.Image = My.Resources.ide
+        thecarid = 0
+        lbcarkind.Text = ""
 
         pnn.Visible = True
     End Sub
@@ -254,7 +259,7 @@ sqltext(txfath.Text.Trim), sqltext(txnational.Text.Trim), sqltext(txident.Text.T
 
         outp = ConnectToHtmlServer.rw(comad)
         If outp.Trim = "Ok" Then
-            comad = "Select max(id) as 'id' from drivers"
+            comad = String.Format("Select max(id) as 'id' from drivers where fname = '{0}' And lname = '{1}' And fath = '{2}'", sqltext(txname.Text.Trim), sqltext(txlast.Text.Trim), sqltext(txfath.Text.Trim))
             outp = ConnectToHtmlServer.rw(comad)
             xider = JsonConvert.DeserializeObject(Of List(Of ider))(outp)
             comad = xider(0).id
@@ -403,7 +408,7 @@ sqltext(txfath.Text.Trim), sqltext(txnational.Text.Trim), sqltext(txident.Text.T
 
         str = InputBox("أدخل المعلومة الجديدة" & Environment.NewLine & "أدخل 1 إذا كان سائق" & Environment.NewLine &
                        "أدخل 2 إذا كان مالك", "تعديل")
-        If Val(str) > 2 Or (Val(str) < 1) Then
+        If Val(str) <> 1 And Val(str) <> 2 Then
             Return
         End If
         If Val(str) = 1 Then
@@ -499,7 +504,7 @@ sqltext(txfath.Text.Trim), sqltext(txnational.Text.Trim), sqltext(txident.Text.T
             str = str & publican.lstmalek(i).id.ToString & " - " & publican.lstmalek(i).fullname & Environment.NewLine
         Next
         Dim xstr As String = InputBox(str, "اختر رقم المالك")
-        If Val(xstr) = 0 Then
+        If Val(xstr) = 0 And xstr.Trim <> "0" Then
             Return
         End If
         Dim out As String
@@ -556,6 +561,7 @@ sqltext(txfath.Text.Trim), sqltext(txnational.Text.Trim), sqltext(txident.Text.T
         If lst.SelectedIndex < 0 Then
             Return
         End If
+        thecarid = 0
         FrmChooseCarForDriver.ShowDialog()
         If thecarid = 0 Then
             Return

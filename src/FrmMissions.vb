@@ -75,7 +75,7 @@ Public Class FrmMissions
 
         Dim l As String = " - "
         For i = 0 To dgv.Rows.Count - 1
-            If i = dgv.Rows.Count - 1 Then l = ""
+            If i >= dgv.Rows.Count - If(dgv.AllowUserToAddRows, 2, 1) Then l = ""
 
             sr = sr & Trim(dgv.Item(0, i).Value) & l
 
@@ -92,7 +92,7 @@ Public Class FrmMissions
         End If
         Dim l As String = " - "
         For i = 0 To dgv.Rows.Count - 1
-            If i = dgv.Rows.Count - 1 Then l = ""
+            If i >= dgv.Rows.Count - If(dgv.AllowUserToAddRows, 2, 1) Then l = ""
             sr = sr & Trim(dgv.Item(0, i).Value) & l
         Next
         lbser.Text = sr
@@ -282,7 +282,7 @@ Public Class FrmMissions
     End Sub
     Private Sub theNew()
 
-        GID = Format(Now(), "yyyyMMddhhmmss")
+        GID = Format(Now(), "yyyyMMddHHmmss")
         dgv.Rows.Clear()
         lbcount.Text = String.Format("({0}) خط السير مفصل", 0)
         dgveria.Rows.Clear()
@@ -340,7 +340,7 @@ done, esc(lbser.Text), esc(userfullname), esc(userfullname), esc(txext.Text.Trim
         If mes.Trim = "Ok" Then
 
             Dim typer As New List(Of ider)
-            sql = "Select max(id) as 'id' from allof"
+            sql = $"Select max(id) as 'id' from allof where gid = '{GID}'"
             typer = JsonConvert.DeserializeObject(Of List(Of ider))(rw(sql))
             id = typer(0).id
 
@@ -360,20 +360,23 @@ done, esc(lbser.Text), esc(userfullname), esc(userfullname), esc(txext.Text.Trim
             Next
             dgv.AllowUserToAddRows = True
             dgveria.AllowUserToAddRows = True
-            ' now
-            sqlpsub = sqlp & sqlpsub
+            ' now; with no area rows the last route row keeps its comma
+            sqlpsub = sqlp & sqlpsub.TrimEnd(","c)
 
             ' exec this query
             mes = rw(sqlpsub)
             If mes.Trim = "Ok" Then
 
-                Dim imgres As String = bsmloadimage(id, pic.Image, "mission")
-                If Val(imgres) = typer(0).id Then
+                mes = bsmloadimage(id, pic.Image, "mission")
+                If Val(mes) = typer(0).id Then
                     MsgBox("تم الحفظ بنجاح", MsgBoxStyle.Information, "حفظ")
                     Return True
                 End If
 
             End If
+            ' What a failed save wrote under this GID is taken back, so saving again makes no copy.
+            rw($"Delete from allof where gid = '{GID}'")
+            rw($"Delete from pathes where gid = '{GID}'")
         End If
         MsgBox(mes.Trim)
         Return False
@@ -456,7 +459,7 @@ done, esc(lbser.Text), esc(userfullname), esc(userfullname), esc(txext.Text.Trim
 
         Dim l As String = " - "
         For i = 0 To dgveria.Rows.Count - 1
-            If i = dgveria.Rows.Count - 1 Then l = ""
+            If i >= dgveria.Rows.Count - If(dgveria.AllowUserToAddRows, 2, 1) Then l = ""
 
             sr = sr & Trim(dgveria.Item(0, i).Value) & l
 
@@ -473,7 +476,7 @@ done, esc(lbser.Text), esc(userfullname), esc(userfullname), esc(txext.Text.Trim
         End If
         Dim l As String = " - "
         For i = 0 To dgveria.Rows.Count - 1
-            If i = dgveria.Rows.Count - 1 Then l = ""
+            If i >= dgveria.Rows.Count - If(dgveria.AllowUserToAddRows, 2, 1) Then l = ""
             sr = sr & Trim(dgveria.Item(0, i).Value) & l
         Next
         lberia.Text = sr

@@ -108,7 +108,7 @@ Public Class FrmMissionsMidy
         Dim add As String = " - "
         For i As Integer = 0 To dgv.Rows.Count - 1
 
-            If i = dgv.Rows.Count - 1 Then
+            If i >= dgv.Rows.Count - If(dgv.AllowUserToAddRows, 2, 1) Then
                 add = ""
             End If
             myser += Trim(dgv(0, i).Value) & add
@@ -128,7 +128,7 @@ Public Class FrmMissionsMidy
         Dim add As String = " - "
         For i As Integer = 0 To dgv.Rows.Count - 1
 
-            If i = dgv.Rows.Count - 1 Then
+            If i >= dgv.Rows.Count - If(dgv.AllowUserToAddRows, 2, 1) Then
                 add = ""
             End If
             myser += Trim(dgv(0, i).Value) & add
@@ -233,12 +233,13 @@ Public Class FrmMissionsMidy
 
         If caser = "تعديل" Then
 
-            Dim tmp As String = $"Delete from allof where gid = '{oldgid}'"
-
-            rw(tmp)
-            tmp = $"Delete from pathes where gid = '{oldgid}'"
-            rw(tmp)
+            ' The old mission and its routes go only once the edited copy is saved.
             If saver() = True Then
+                Dim tmp As String = $"Delete from allof where gid = '{oldgid}'"
+
+                rw(tmp)
+                tmp = $"Delete from pathes where gid = '{oldgid}'"
+                rw(tmp)
                 Me.Close()
             End If
 
@@ -248,7 +249,7 @@ Public Class FrmMissionsMidy
 
         If caser = "تكرار" Then
 
-            GID = Format(Now, "ddMMyyyyhhmmss")
+            GID = Format(Now, "yyyyMMddHHmmss")
 
             If saver() = True Then
                 Me.Close()
@@ -372,7 +373,7 @@ Public Class FrmMissionsMidy
     End Sub
 
     Private Sub theNew()
-        Me.GID = Format(Now, "yyyyMMddhhmmss")
+        Me.GID = Format(Now, "yyyyMMddHHmmss")
         dgv.Rows.Clear()
         lbcount.Text = $"({0}) خط السير مفصل"
         dton.Value = Now
@@ -408,17 +409,17 @@ Public Class FrmMissionsMidy
 
         Dim mysql As String = $"Insert into allof (gid, dton, mohon, cityon, jehaon, dtexpire, mohexpire, cityexpire, jehaexpire, driverid
       ,carid,theref,dtstart,dtend,orgid,moaredid,help,quant,erias,done,alser,newuser,updateuser,ext,notes,bolisa) values(
-'{Me.GID}','{Format(Me.dton.Value, "yyyy-MM-dd")}','{cmbmohon.Text.Trim}','{cmbcity1.Text.Trim}','{txjiha1.Text.Trim}','{Format(Me.dtoff.Value, "yyyy-MM-dd")}',
-'{cmbmohexpire.Text.Trim}','{cmbcity2.Text.Trim}','{txjeha2.Text.Trim}',{cmbdriver.SelectedValue},{cmbcar.SelectedValue},'{txref.Text.Trim}',
+'{Me.GID}','{Format(Me.dton.Value, "yyyy-MM-dd")}','{esc(cmbmohon.Text.Trim)}','{esc(cmbcity1.Text.Trim)}','{esc(txjiha1.Text.Trim)}','{Format(Me.dtoff.Value, "yyyy-MM-dd")}',
+'{esc(cmbmohexpire.Text.Trim)}','{esc(cmbcity2.Text.Trim)}','{esc(txjeha2.Text.Trim)}',{cmbdriver.SelectedValue},{cmbcar.SelectedValue},'{esc(txref.Text.Trim)}',
 '{Format(Me.dtstart.Value, "yyyy-MM-dd")}','{Format(Me.dtend.Value, "yyyy-MM-dd")}',{cmbfrom.SelectedValue},{cmbmoared.SelectedValue},
-'{txhelps.Text.Trim}','{txquant.Text.Trim}','{lberia.Text.Trim}',{do1},'{Me.lbser.Text}','{pastnewuser}','{userfullname}','{txext.Text.Trim}','{txnotes.Text.Trim}',{ddd1})"
+'{esc(txhelps.Text.Trim)}','{esc(txquant.Text.Trim)}','{esc(lberia.Text.Trim)}',{do1},'{esc(Me.lbser.Text)}','{esc(pastnewuser)}','{esc(userfullname)}','{esc(txext.Text.Trim)}','{esc(txnotes.Text.Trim)}',{ddd1})"
         Dim msg As String
 
         msg = rw(mysql)
 
         If msg.Trim = "Ok" Then
             Dim ider As New List(Of ider)
-            mysql = "Select max(id) as 'id' from allof"
+            mysql = $"Select max(id) as 'id' from allof where gid = '{Me.GID}'"
 
 
             ider = JsonConvert.DeserializeObject(Of List(Of ider))(rw(mysql))
@@ -435,7 +436,7 @@ Public Class FrmMissionsMidy
 
             For i As Integer = 0 To dgv.Rows.Count - 1
 
-                values &= $"('{Me.GID}','{Trim(dgv(0, i).Value)}','pp')" & comma
+                values &= $"('{Me.GID}','{esc(Trim(dgv(0, i).Value))}','pp')" & comma
 
             Next
 
@@ -443,27 +444,32 @@ Public Class FrmMissionsMidy
                 If i = dgveria.Rows.Count - 1 Then
                     comma = ""
                 End If
-                values &= $"('{Me.GID}','{Trim(dgveria(0, i).Value)}','ee')" & comma
+                values &= $"('{Me.GID}','{esc(Trim(dgveria(0, i).Value))}','ee')" & comma
 
             Next
 
 
             dgv.AllowUserToAddRows = True
             dgveria.AllowUserToAddRows = True
-            values = batch & values
+            ' With no area rows the last route row keeps its comma.
+            values = batch & values.TrimEnd(","c)
 
 
             msg = rw(values)
 
             If msg.Trim = "Ok" Then
 
-                If Val(bsmloadimage(newi, pic.Image, "mission")) = ider(0).id Then
+                msg = bsmloadimage(newi, pic.Image, "mission")
+                If Val(msg) = ider(0).id Then
                     MsgBox("تم الحفظ بنجاح", vbInformation, "حفظ")
                     saver = True
                     Exit Function
                 End If
 
             End If
+            ' What a failed save wrote under this GID is taken back, so saving again makes no copy.
+            rw($"Delete from allof where gid = '{Me.GID}'")
+            rw($"Delete from pathes where gid = '{Me.GID}'")
 
         End If
 
@@ -471,6 +477,12 @@ Public Class FrmMissionsMidy
 
         saver = False
 
+    End Function
+
+    ' doubles single quotes so a value stays inside its SQL string literal
+    Private Function esc(ByVal s As String) As String
+        If s Is Nothing Then Return s
+        Return s.Replace("'", "''")
     End Function
 
     Private Function ct(tx As TextBox, st As String) As Boolean
@@ -569,6 +581,9 @@ Public Class FrmMissionsMidy
                 Exit For
             End If
         Next
+        ' A stored value no longer listed leaves its box blank; under Mono the first -1 moves the
+        ' box to its first item and the second leaves it blank.
+        If cmbdriver.SelectedValue <> allof(0).driverid Then cmbdriver.SelectedIndex = -1 : cmbdriver.SelectedIndex = -1
         For i As Integer = 0 To cmbcar.Items.Count - 1
             cmbcar.SelectedIndex = i
             If cmbcar.SelectedValue = allof(0).carid Then
@@ -576,6 +591,7 @@ Public Class FrmMissionsMidy
                 Exit For
             End If
         Next
+        If cmbcar.SelectedValue <> allof(0).carid Then cmbcar.SelectedIndex = -1 : cmbcar.SelectedIndex = -1
 
         txref.Text = allof(0).theref
         dtstart.Value = allof(0).dtstart
@@ -589,6 +605,7 @@ Public Class FrmMissionsMidy
                 Exit For
             End If
         Next
+        If cmbfrom.SelectedValue <> allof(0).orgid Then cmbfrom.SelectedIndex = -1 : cmbfrom.SelectedIndex = -1
         For i As Integer = 0 To cmbmoared.Items.Count - 1
             cmbmoared.SelectedIndex = i
             If cmbmoared.SelectedValue = allof(0).moaredid Then
@@ -596,6 +613,7 @@ Public Class FrmMissionsMidy
                 Exit For
             End If
         Next
+        If cmbmoared.SelectedValue <> allof(0).moaredid Then cmbmoared.SelectedIndex = -1 : cmbmoared.SelectedIndex = -1
         txhelps.Text = allof(0).help.Trim
         txquant.Text = allof(0).quant.Trim
         lberia.Text = allof(0).erias.Trim
@@ -668,8 +686,11 @@ Public Class FrmMissionsMidy
 
 
             Dim httpRequest As HttpWebRequest = HttpWebRequest.Create(picpath)
-            Dim httpResponse As HttpWebResponse = httpRequest.GetResponse()
-            pic.Image = Image.FromStream(httpResponse.GetResponseStream())
+            Using httpResponse As HttpWebResponse = httpRequest.GetResponse()
+                Dim ms As New IO.MemoryStream
+                httpResponse.GetResponseStream().CopyTo(ms)
+                pic.Image = Image.FromStream(ms)
+            End Using
 
         Catch ex As Exception
 
@@ -713,7 +734,7 @@ Public Class FrmMissionsMidy
         Dim add As String = " - "
         For i As Integer = 0 To dgveria.Rows.Count - 1
 
-            If i = dgveria.Rows.Count - 1 Then
+            If i >= dgveria.Rows.Count - If(dgveria.AllowUserToAddRows, 2, 1) Then
                 add = ""
             End If
             myser += Trim(dgveria(0, i).Value) & add
@@ -735,7 +756,7 @@ Public Class FrmMissionsMidy
         Dim add As String = " - "
         For i As Integer = 0 To dgveria.Rows.Count - 1
 
-            If i = dgveria.Rows.Count - 1 Then
+            If i >= dgveria.Rows.Count - If(dgveria.AllowUserToAddRows, 2, 1) Then
                 add = ""
             End If
             myser += Trim(dgveria(0, i).Value) & add

@@ -70,10 +70,10 @@ Public Class FrmModiMissions
         End If
         Dim ssto As String = " - "
 
-        ' The placeholder is the last row, so it is the one that loses the separator. Stops "A"
-        ' and "B" plus the placeholder give "A - B - ".
+        ' The last stop before the placeholder loses the separator. Stops "A" and "B" plus the
+        ' placeholder give "A - B".
         For i = 0 To dgv.Rows.Count - 1
-            If i = dgv.Rows.Count - 1 Then ssto = ""
+            If i >= dgv.Rows.Count - If(dgv.AllowUserToAddRows, 2, 1) Then ssto = ""
             st = st & Trim(dgv(0, i).Value) & ssto
         Next
         lbser.Text = st
@@ -90,7 +90,7 @@ Public Class FrmModiMissions
         Dim ssto As String = " - "
 
         For i = 0 To dgv.Rows.Count - 1
-            If i = dgv.Rows.Count - 1 Then ssto = ""
+            If i >= dgv.Rows.Count - If(dgv.AllowUserToAddRows, 2, 1) Then ssto = ""
             st = st & Trim(dgv(0, i).Value) & ssto
         Next
         lbser.Text = st
@@ -187,24 +187,23 @@ Public Class FrmModiMissions
             Exit Sub
         End If
 
-        ' For an edit, the old mission and path rows go first, and the record is written again
-        ' under the GID made by theNew at load, not under oldgid. Any caser other than these two
-        ' passes every check but saves nothing.
+        ' For an edit, the record is written again under the GID made by theNew at load, not
+        ' under oldgid, and the old mission and path rows go once it is saved. Any caser other
+        ' than these two passes every check but saves nothing.
         If caser = "تعديل" Then
-            Dim sto As String = String.Format("Delete from allof where gid = '{0}'", sq(oldgid))
-            rw(sto)
-            sto = String.Format("Delete from pathes where gid = '{0}'", sq(oldgid))
-            rw(sto)
             If saver() Then
+                Dim sto As String = String.Format("Delete from allof where gid = '{0}'", sq(oldgid))
+                rw(sto)
+                sto = String.Format("Delete from pathes where gid = '{0}'", sq(oldgid))
+                rw(sto)
                 Me.Close()
             End If
 
         End If
 
-        ' A copy gets a fresh GID here in day-first order, unlike theNew's year-first order. Both
-        ' use hh, the 12-hour clock, so 02 and 14 o'clock give the same digits.
+        ' A copy gets a fresh GID here, in theNew's order on the 24-hour clock.
         If caser = "تكرار" Then
-            GID = Format(Now, "ddMMyyyyhhmmss")
+            GID = Format(Now, "yyyyMMddHHmmss")
             If saver() Then
                 Me.Close()
             End If
@@ -300,7 +299,7 @@ Public Class FrmModiMissions
         End If
     End Sub
     Private Sub theNew()
-        GID = Format(Now, "yyyyMMddhhmmss")
+        GID = Format(Now, "yyyyMMddHHmmss")
         dgv.Rows.Clear()
         lbcount.Text = String.Format("({0}) خط السير مفصل", 0)
         dton.Value = Now
@@ -369,7 +368,10 @@ Public Class FrmModiMissions
             dgv.AllowUserToAddRows = True
             vl = sel & vl
             res = rw(vl)
-
+            ' A failed path insert takes back the mission row written under this GID.
+            If res.Trim <> "Ok" Then rw(String.Format("Delete from allof where gid = '{0}'", sq(GID)))
+        End If
+        If res.Trim = "Ok" Then
             MsgBox("تم حفظ المهمة بنجاح")
             Return True
         Else
@@ -407,17 +409,19 @@ Public Class FrmModiMissions
         txjiha1.Text = lsorgna(0).jehaon.Trim
         txjeha2.Text = lsorgna(0).jehaexpire.Trim
 
-        ' Each candidate is selected in turn until the value matches. With no match the last item
-        ' stays selected. Each step also fires SelectedIndexChanged, so lbphone follows along.
+        ' Each candidate is selected in turn until the value matches. With no match nothing stays
+        ' selected. Each step also fires SelectedIndexChanged, so lbphone follows along.
         For i = 0 To cmbdriver.Items.Count - 1
             cmbdriver.SelectedIndex = i
             If cmbdriver.SelectedValue = lsorgna(0).driverid Then Exit For
         Next
+        If cmbdriver.SelectedValue <> lsorgna(0).driverid Then cmbdriver.SelectedIndex = -1
 
         For i = 0 To cmbcar.Items.Count - 1
             cmbcar.SelectedIndex = i
             If cmbcar.SelectedValue = lsorgna(0).carid Then Exit For
         Next
+        If cmbcar.SelectedValue <> lsorgna(0).carid Then cmbcar.SelectedIndex = -1
 
         txref.Text = lsorgna(0).theref
         dtstart.Value = lsorgna(0).dtstart
@@ -428,11 +432,13 @@ Public Class FrmModiMissions
             cmbfrom.SelectedIndex = i
             If cmbfrom.SelectedValue = lsorgna(0).orgid Then Exit For
         Next
+        If cmbfrom.SelectedValue <> lsorgna(0).orgid Then cmbfrom.SelectedIndex = -1
 
         For i = 0 To cmbmoared.Items.Count - 1
             cmbmoared.SelectedIndex = i
             If cmbmoared.SelectedValue = lsorgna(0).moaredid Then Exit For
         Next
+        If cmbmoared.SelectedValue <> lsorgna(0).moaredid Then cmbmoared.SelectedIndex = -1
 
         txhelps.Text = lsorgna(0).help.Trim
         txquant.Text = lsorgna(0).quant.Trim
@@ -453,13 +459,17 @@ Public Class FrmModiMissions
             dgv(0, ix).Value = lspathes(i).thename.Trim
         Next
         dgv.AllowUserToAddRows = True
+        lbcount.Text = String.Format("({0}) خط السير مفصل", dgv.Rows.Count - 1)
 
         pic.Image = Nothing
-        Dim imgPath As String = String.Format("http://{0}/drvimg/{1}.jpg", htmlserver, lsorgna(0).id)
+        Dim imgPath As String = String.Format("http://{0}/missionimg/{1}.jpg", htmlserver, lsorgna(0).id)
         Try
             Dim request As HttpWebRequest = HttpWebRequest.Create(imgPath)
-            Dim response As HttpWebResponse = request.GetResponse()
-            pic.Image = Image.FromStream(response.GetResponseStream())
+            Using response As HttpWebResponse = request.GetResponse()
+                Dim ms As New IO.MemoryStream
+                response.GetResponseStream().CopyTo(ms)
+                pic.Image = Image.FromStream(ms)
+            End Using
 
         Catch ex As Exception
             ' A missing image (404) shows the built-in placeholder. Other failures are reported

@@ -40,6 +40,7 @@ Public Class FrmReportAlser
 
     Sub filer()
         dgv.Rows.Clear()
+        lbquant.Text = "0"
         ' Trips are matched on the province names shown in the boxes, not their ids. Single quotes
         ' are doubled so a name containing one stays inside the SQL literal.
         Dim ss As String = String.Format("Select *, (select fname + ' ' +fath + ' ' +  lname  from drivers where drivers.id = allof.driverid)  as 'dname' , (select mob1  from drivers where drivers.id = allof.driverid)  as 'dphone' from allof Where mohon='{0}' And mohexpire = '{1}' ", cmbon.Text.Trim().Replace("'", "''"), cmbof.Text.Trim().Replace("'", "''"))
@@ -54,8 +55,8 @@ Public Class FrmReportAlser
             dgv.Item(0, dgv.Rows.Count - 1).Value = lz(j).theref & "\" & lz(j).ext
             dgv.Item(1, dgv.Rows.Count - 1).Value = lz(j).mohon & " - " & lz(j).cityon & " - " & lz(j).jehaon
             dgv.Item(2, dgv.Rows.Count - 1).Value = lz(j).mohexpire & " - " & lz(j).cityexpire & " - " & lz(j).jehaexpire
-            Dim bb As Date = Format(lz(j).dtstart, "dd/MM/yyyy")
-            Dim bb1 As Date = Format(lz(j).dtend, "dd/MM/yyyy")
+            Dim bb As Date = lz(j).dtstart.Date
+            Dim bb1 As Date = lz(j).dtend.Date
             dgv.Item(3, dgv.Rows.Count - 1).Value = bb
             dgv.Item(4, dgv.Rows.Count - 1).Value = bb1
             dgv.Item(5, dgv.Rows.Count - 1).Value = lz(j).alser

@@ -28,6 +28,7 @@ Public Class FrmReportIntelakJeha
 
     Sub filer()
         dgv.Rows.Clear()
+        lbquant.Text = "0"
         If txname.Text.Length = 0 Then
             Exit Sub
         End If
@@ -49,8 +50,8 @@ Public Class FrmReportIntelakJeha
                 dgv.Item(3, c).Value = dsp(i).mohon & " - " & dsp(i).cityon & " - " & dsp(i).jehaon
                 dgv.Item(4, c).Value = dsp(i).mohexpire & " - " & dsp(i).cityexpire & " - " & dsp(i).jehaexpire
 
-                Dim d1 As Date = Format(dsp(i).dtstart, "dd/MM/yyyy")
-                Dim d2 As Date = Format(dsp(i).dtend, "dd/MM/yyyy")
+                Dim d1 As Date = dsp(i).dtstart.Date
+                Dim d2 As Date = dsp(i).dtend.Date
 
                 dgv.Item(5, c).Value = d1
                 dgv.Item(6, c).Value = d2

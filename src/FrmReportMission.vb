@@ -36,6 +36,7 @@ Public Class FrmReportMission
 
 
         dgv.Rows.Clear()
+        lbquant.Text = "0"
         Dim mysql As String = ""
         If cmbboloi.SelectedIndex = 0 Then
             mysql = String.Format("Select *,(select moror + ' ' + no as carno from cars where cars.id = allof.carid)  as 'carno', (select fname + ' ' +fath + ' ' +  lname  from drivers where drivers.id = allof.driverid)  as 'dname' , (select mob1  from drivers where drivers.id = allof.driverid)  as 'dphone' , (select thename from orgna where orgna.id = allof.orgid)  as 'oname',(select fname + ' ' + lname as 'fullname' from moared where moared.id = allof.moaredid)  as 'mname'  from allof where done ={0} And dtstart between '{1}' And '{2}' ", isdone, Format(dtf.Value, "yyyy-MM-dd"), Format(dtt.Value, "yyyy-MM-dd"))
@@ -64,8 +65,8 @@ Public Class FrmReportMission
                 dgv.Item(3, lastrow).Value = items(I).carno
                 dgv.Item(4, lastrow).Value = items(I).jehaon
                 dgv.Item(5, lastrow).Value = items(I).jehaexpire
-                Dim dtsta As Date = Format(items(I).dtstart, "dd/MM/yyyy")
-                Dim dtend As Date = Format(items(I).dtend, "dd/MM/yyyy")
+                Dim dtsta As Date = items(I).dtstart.Date
+                Dim dtend As Date = items(I).dtend.Date
                 dgv.Item(6, lastrow).Value = dtsta
                 dgv.Item(7, lastrow).Value = dtend
                 dgv.Item(8, lastrow).Value = items(I).alser

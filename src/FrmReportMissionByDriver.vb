@@ -102,11 +102,9 @@ Public Class FrmReportMissionByDriver
 
                     dgv.Item(4, kk).Value = s(i).jehaon
                     dgv.Item(5, kk).Value = s(i).jehaexpire
-                    ' The text round trip drops the time of day, so 14:30 on a day becomes
-                    ' midnight of that day. CDate parses with the current culture, which must read
-                    ' the day before the month.
-                    Dim dts As DateTime = CDate(Format(s(i).dtstart, "dd/MM/yyyy"))
-                    Dim dte As DateTime = CDate(Format(s(i).dtend, "dd/MM/yyyy"))
+                    ' The time of day is dropped, so 14:30 on a day becomes midnight of that day.
+                    Dim dts As DateTime = s(i).dtstart.Date
+                    Dim dte As DateTime = s(i).dtend.Date
                     ' Column indexes follow the designer's column order. dgv_CellClick also reads
                     ' 15, 18 and 19, so moving a column breaks both places.
                     dgv.Item(6, kk).Value = dts

@@ -57,8 +57,8 @@ Public Class FrmReportMissionByMoard
             dgv.Item(3, nrow).Value = lst(i).carno
             dgv.Item(4, nrow).Value = lst(i).jehaon
             dgv.Item(5, nrow).Value = lst(i).jehaexpire
-            Dim s As Date = Format(lst(i).dtstart, "dd/MM/yyyy")
-            Dim s1 As Date = Format(lst(i).dtend, "dd/MM/yyyy")
+            Dim s As Date = lst(i).dtstart.Date
+            Dim s1 As Date = lst(i).dtend.Date
             dgv.Item(6, nrow).Value = s
             dgv.Item(7, nrow).Value = s1
             dgv.Item(8, nrow).Value = lst(i).alser

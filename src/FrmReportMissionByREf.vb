@@ -14,6 +14,7 @@ Public Class FrmReportMissionByREf
     End Sub
     Sub filer()
         dgv.Rows.Clear()
+        lbquant.Text = "0"
 
         If txref.Text.Length = 0 Then Exit Sub
         Dim qry As String = ""
@@ -49,8 +50,8 @@ Public Class FrmReportMissionByREf
             dgv.Item(3, tot).Value = res.Item(i).carno
             dgv.Item(4, tot).Value = res.Item(i).jehaon
             dgv.Item(5, tot).Value = res.Item(i).jehaexpire
-            Dim d1 As Date = Format(res.Item(i).dtstart, "dd/MM/yyyy")
-            Dim d2 As Date = Format(res.Item(i).dtend, "dd/MM/yyyy")
+            Dim d1 As Date = res.Item(i).dtstart.Date
+            Dim d2 As Date = res.Item(i).dtend.Date
             dgv.Item(6, tot).Value = d1
             dgv.Item(7, tot).Value = d2
             dgv.Item(8, tot).Value = res.Item(i).alser

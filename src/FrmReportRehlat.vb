@@ -130,6 +130,7 @@ Public Class FrmReportRehlat
 
     Public Sub informer()
         dgv.Rows.Clear()
+        lbquant.Text = "0"
         Dim sql As String = ""
         If ch1.Checked = True And ch2.Checked = False Then
             ' Single quotes are doubled so that names containing an apostrophe stay inside the SQL
@@ -143,7 +144,7 @@ Public Class FrmReportRehlat
             sql = String.Format("Select *,(Select fname + ' ' + fath + ' ' + lname from drivers where drivers.id = info.driver) as 'dname' ,(Select mob1 from drivers where drivers.id = info.driver) as 'dphone' from info where mohon ='{0}' And cityon = '{1}' And mohof ='{2}' And cityof = '{3}' And thedate >= '{4}'   ", cmbm1.Text.Trim.Replace("'", "''"), cmbc1.Text.Trim.Replace("'", "''"), cmbm2.Text.Trim.Replace("'", "''"), cmbc2.Text.Trim.Replace("'", "''"), Format(dtf.Value, "yyyy-MM-dd"))
         End If
 
-        ' With neither group checked, the grid is already cleared but lbquant keeps its old count.
+        ' With neither group checked, the grid and lbquant are already cleared.
         If ch1.Checked = False And ch2.Checked = False Then Exit Sub
 
         Dim res As String = ConnectToHtmlServer.rw(sql)

@@ -82,8 +82,8 @@ Public Class FrmReportsRefDetailsBymoaredDriver
             dgv.Item(2, u).Value = ls11.Item(i).carno
             dgv.Item(3, u).Value = ls11.Item(i).mohon & " " & ls11.Item(i).cityon & " " & ls11.Item(i).jehaon
             dgv.Item(4, u).Value = ls11.Item(i).mohexpire & " " & ls11.Item(i).cityexpire & " " & ls11.Item(i).jehaexpire
-            Dim ster As Date = Format(ls11.Item(i).dtstart, "dd/MM/yyyy")
-            Dim sndr As Date = Format(ls11.Item(i).dtend, "dd/MM/yyyy")
+            Dim ster As Date = ls11.Item(i).dtstart.Date
+            Dim sndr As Date = ls11.Item(i).dtend.Date
             dgv.Item(5, u).Value = ster
             dgv.Item(6, u).Value = sndr
             dgv.Item(7, u).Value = ls11.Item(i).alser

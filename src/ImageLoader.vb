@@ -36,7 +36,7 @@ Module ImageLoader
             DataBasePassword = "<LOCAL_DATABASE_PASSWORD>"
         End If
 
-        Dim httpClient As New HttpClient()
+        Dim httpClient As HttpClient = client
         Dim imgbyte As Byte()
         Dim ms As New MemoryStream
         Dim lstpi As New List(Of paket)

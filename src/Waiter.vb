@@ -5,6 +5,9 @@ Public Class Waiter
     Public q As String
     Private Async Sub Waiter_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
         Try
+            ' Yields first, so a call that fails at once closes the dialog only after Shown returns;
+            ' under Mono a dialog closed inside Shown never raises Shown again.
+            Await Task.Yield()
             httpresu = Await ask()
         Catch ex As Exception
             httpresu = ex.Message

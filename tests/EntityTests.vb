@@ -172,6 +172,15 @@ Public Class EntityTests
         frm.Button4.PerformClick()
         Assert.AreEqual(1, Rows(Of Drivers)($"select * from drivers where id = {driver.id}").Single().del)
         Assert.IsFalse(lstdrivers.Exists(Function(d) d.id = driver.id))
+        ' A new driver saved without choosing a car gets none, whatever was chosen before.
+        Dim second = Unique("drv")
+        frm.Button7.PerformClick()
+        frm.txname.Text = second
+        frm.txlast.Text = "Last"
+        frm.txfath.Text = "Father"
+        Answer("OK")
+        frm.Button8.PerformClick()
+        Assert.AreEqual(0, Rows(Of Drivers)($"select * from drivers where fname = '{second}'").Single().carid)
         frm.Close()
     End Sub
 End Class

@@ -123,15 +123,43 @@ Public Class MissionTests
         Assert.AreEqual(d.CarId, frm.cmbcar.SelectedValue)
         Assert.AreEqual("0933", frm.lbphone.Text)
         Assert.AreEqual(2, frm.dgv.Rows.Count - 1)
-        frm.txhelps.Text = "rice"
+        frm.txhelps.Text = "Ali's rice"
+        frm.dgveria.Item(0, 0).Value = "A1's"
         Answer("OK")
         frm.Button8.PerformClick()
         CollectionAssert.AreEqual({"تم الحفظ بنجاح"}, Messages)
         Dim m = Rows(Of allof)($"select * from allof where theref = '{ref}'").Single()
-        Assert.AreEqual("rice", m.help)
+        Assert.AreEqual("Ali's rice", m.help)
+        StringAssert.StartsWith("A1's", m.erias)
         Assert.AreEqual(d.City2, m.cityexpire)
         Assert.IsEmpty(Rows(Of pathes)($"select * from pathes where gid = '{oldgid}'"))
-        CollectionAssert.AreEqual({"R1 pp", "R2 pp", "A1 ee"}, Rows(Of pathes)($"select * from pathes where gid = '{m.gid}' order by id").Select(Function(p) p.thename & " " & p.kind))
+        CollectionAssert.AreEqual({"R1 pp", "R2 pp", "A1's ee"}, Rows(Of pathes)($"select * from pathes where gid = '{m.gid}' order by id").Select(Function(p) p.thename & " " & p.kind))
+    End Sub
+
+    <Test>
+    Public Sub FailedEditKeepsTheMission()
+        Dim d As New Data
+        Dim ref = Unique("ref")
+        Dim id = d.Mission(ref)
+        Dim oldgid = Rows(Of allof)($"select * from allof where id = {id}").Single().gid
+        ' Its stored picture is damaged, so the form has none to send again.
+        Dim folder = Path.Combine(Harness.Server.Folder, "missionimg")
+        Directory.CreateDirectory(folder)
+        File.WriteAllText(Path.Combine(folder, id & ".jpg"), "not a picture")
+        Dim finder = Find(ref)
+        Answer("OK")
+        ClickCell(finder.dgv, 7, 0)
+        Pump()
+        Dim frm = Forms.FrmMissionsMidy
+        Assert.IsNull(frm.pic.Image)
+        frm.txhelps.Text = "rice"
+        Answer("OK")
+        frm.Button8.PerformClick()
+        Assert.AreEqual(1, Messages.Count)
+        Assert.AreEqual("flour", Rows(Of allof)($"select * from allof where theref = '{ref}'").Single().help)
+        Assert.AreEqual(3, Rows(Of pathes)($"select * from pathes where gid = '{oldgid}'").Count)
+        Assert.AreEqual(3, Rows(Of pathes)($"select * from pathes where gid in (select gid from allof where theref = '{ref}')").Count)
+        frm.Close()
     End Sub
 
     <Test>
@@ -148,6 +176,19 @@ Public Class MissionTests
         Answer("OK")
         frm.Button8.PerformClick()
         CollectionAssert.AreEqual({"يجب اضافة خطوط السير"}, Messages)
+        Assert.AreEqual("flour", Rows(Of allof)($"select * from allof where id = {id}").Single().help)
+        frm.Close()
+        ' A mission whose driver was deleted shows no driver, and must be given one.
+        Sql($"update drivers set del = 1 where id = {d.DriverId}")
+        ReloadLists()
+        ClickCell(Find(ref).dgv, 7, 0)
+        Pump()
+        frm = Forms.FrmMissionsMidy
+        Assert.AreEqual(-1, frm.cmbdriver.SelectedIndex)
+        frm.txhelps.Text = "rice"
+        Answer("OK")
+        frm.Button8.PerformClick()
+        CollectionAssert.AreEqual({"يجب اختيار السائق"}, Messages)
         Assert.AreEqual("flour", Rows(Of allof)($"select * from allof where id = {id}").Single().help)
         frm.Close()
     End Sub

@@ -240,6 +240,54 @@ Public Class ReportTests
         frm.Close()
     End Sub
 
+    ''' <summary>
+    ''' Runs a report from its menu item for one day alone and gives its first row's date.
+    ''' </summary>
+    Private Function FirstDate(Of T As Form)(item As ToolStripMenuItem, day As Date, col As Integer, fill As Action(Of T)) As Object
+        Click(item)
+        Dim frm = CType(Application.OpenForms.Cast(Of Form).Last(Function(x) x.GetType() Is GetType(T)), T)
+        For Each picker In frm.Controls.Find("dtf", True).Concat(frm.Controls.Find("dtt", True)).OfType(Of DateTimePicker)
+            picker.Value = day
+        Next
+        fill(frm)
+        CType(frm.Controls.Find("Button8", True)(0), Button).PerformClick()
+        Dim value = CType(frm.Controls.Find("dgv", True)(0), DataGridView).Item(col, 0).Value
+        frm.Close()
+        Return value
+    End Function
+
+    <Test>
+    Public Sub ReportsShowTheMissionDatesUnderAMonthFirstCulture()
+        Dim d As New Data
+        Dim ref = Unique("r")
+        Dim jeha = Unique("j")
+        d.Mission(ref, start:="2025-11-25", jeha:=jeha)
+        Dim day = New Date(2025, 11, 25)
+        Dim was = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+        Try
+            Dim m = Forms.FrmBasic
+            Assert.AreEqual(day, FirstDate(Of FrmAllMissions)(m.ToolStripMenuItem51, day, 6, Sub(frm)
+                                                                                                End Sub))
+            Assert.AreEqual(day, FirstDate(Of FrmReportMission)(m.ToolStripMenuItem31, day, 6, Sub(frm)
+                                                                                                  End Sub))
+            Assert.AreEqual(day, FirstDate(Of FrmReportMissionByDriver)(m.ToolStripMenuItem30, day, 6, Sub(frm) Pick(Of Drivers)(frm.cmb, Function(x) x.id = d.DriverId)))
+            Assert.AreEqual(day, FirstDate(Of FrmReportMissionByMoard)(m.ToolStripMenuItem28, day, 6, Sub(frm) Pick(Of moared)(frm.cmb, Function(x) x.id = d.SupplierId)))
+            Assert.AreEqual(day, FirstDate(Of FrmReportMissionByREf)(m.ToolStripMenuItem29, day, 6, Sub(frm) frm.txref.Text = ref))
+            Assert.AreEqual(day, FirstDate(Of FrmReportIntelakJeha)(m.ToolStripMenuItem34, day, 5, Sub(frm) frm.txname.Text = jeha))
+            Assert.AreEqual(day, FirstDate(Of FrmReportAlser)(m.ToolStripMenuItem26, day, 3, Sub(frm)
+                                                                                                Pick(Of mohafaza)(frm.cmbon, Function(x) x.thename = d.Province)
+                                                                                                Pick(Of mohafaza)(frm.cmbof, Function(x) x.thename = d.Province2)
+                                                                                            End Sub))
+            Assert.AreEqual(day, FirstDate(Of FrmReportsRefDetailsBymoaredDriver)(m.ToolStripMenuItem43, day, 5, Sub(frm)
+                                                                                                                    Pick(Of moared)(frm.cmb, Function(x) x.id = d.SupplierId)
+                                                                                                                    frm.txref.Text = ref
+                                                                                                                End Sub))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = was
+        End Try
+    End Sub
+
     <Test>
     Public Sub ExportToExcelShowsTheMissionsBetweenTheDates()
         Dim d As New Data
