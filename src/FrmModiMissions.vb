@@ -410,18 +410,19 @@ Public Class FrmModiMissions
         txjeha2.Text = lsorgna(0).jehaexpire.Trim
 
         ' Each candidate is selected in turn until the value matches. With no match nothing stays
-        ' selected. Each step also fires SelectedIndexChanged, so lbphone follows along.
+        ' selected: under Mono the first -1 moves the box to its first item and the second leaves
+        ' it blank. Each step also fires SelectedIndexChanged, so lbphone follows along.
         For i = 0 To cmbdriver.Items.Count - 1
             cmbdriver.SelectedIndex = i
             If cmbdriver.SelectedValue = lsorgna(0).driverid Then Exit For
         Next
-        If cmbdriver.SelectedValue <> lsorgna(0).driverid Then cmbdriver.SelectedIndex = -1
+        If cmbdriver.SelectedValue <> lsorgna(0).driverid Then cmbdriver.SelectedIndex = -1 : cmbdriver.SelectedIndex = -1
 
         For i = 0 To cmbcar.Items.Count - 1
             cmbcar.SelectedIndex = i
             If cmbcar.SelectedValue = lsorgna(0).carid Then Exit For
         Next
-        If cmbcar.SelectedValue <> lsorgna(0).carid Then cmbcar.SelectedIndex = -1
+        If cmbcar.SelectedValue <> lsorgna(0).carid Then cmbcar.SelectedIndex = -1 : cmbcar.SelectedIndex = -1
 
         txref.Text = lsorgna(0).theref
         dtstart.Value = lsorgna(0).dtstart
@@ -432,13 +433,13 @@ Public Class FrmModiMissions
             cmbfrom.SelectedIndex = i
             If cmbfrom.SelectedValue = lsorgna(0).orgid Then Exit For
         Next
-        If cmbfrom.SelectedValue <> lsorgna(0).orgid Then cmbfrom.SelectedIndex = -1
+        If cmbfrom.SelectedValue <> lsorgna(0).orgid Then cmbfrom.SelectedIndex = -1 : cmbfrom.SelectedIndex = -1
 
         For i = 0 To cmbmoared.Items.Count - 1
             cmbmoared.SelectedIndex = i
             If cmbmoared.SelectedValue = lsorgna(0).moaredid Then Exit For
         Next
-        If cmbmoared.SelectedValue <> lsorgna(0).moaredid Then cmbmoared.SelectedIndex = -1
+        If cmbmoared.SelectedValue <> lsorgna(0).moaredid Then cmbmoared.SelectedIndex = -1 : cmbmoared.SelectedIndex = -1
 
         txhelps.Text = lsorgna(0).help.Trim
         txquant.Text = lsorgna(0).quant.Trim
