@@ -75,7 +75,7 @@ Public Class FrmAllMissions
         filer()
     End Sub
 
-    Private Sub FrmReportMissionByMoard_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmAllMissions_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         dtf.Value = Now
         dtt.Value = Now
         label1.Text = Me.Text

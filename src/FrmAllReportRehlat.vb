@@ -10,11 +10,11 @@ Public Class FrmAllReportRehlat
         Me.WindowState = FormWindowState.Minimized
     End Sub
 
-    Private Sub FrmReportsRefDetails_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmAllReportRehlat_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         label1.Text = Me.Text
         dtf.Value = Now()
     End Sub
-    Private Sub FrmReportsRefDetails_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+    Private Sub FrmAllReportRehlat_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         dgv.Rows.Clear()
     End Sub
 

@@ -12,7 +12,7 @@ Public Class FrmCars
         Me.Close()
     End Sub
 
-    Private Sub FrmUsers_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmCars_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         label1.Text = Me.Text
         starter = False
     End Sub
@@ -54,7 +54,7 @@ Public Class FrmCars
         Return value.Replace("'", "''")
     End Function
 
-    Private Sub FrmUsers_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
+    Private Sub FrmCars_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
 
         getinfo()
         starter = True

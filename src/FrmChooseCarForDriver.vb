@@ -12,7 +12,7 @@ Public Class FrmChooseCarForDriver
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Me.Close()
     End Sub
-    Private Sub FrmUsers_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmChooseCarForDriver_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         label1.Text = Me.Text
         starter = False
     End Sub
@@ -41,7 +41,7 @@ Public Class FrmChooseCarForDriver
 
     End Sub
 
-    Private Sub FrmUsers_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
+    Private Sub FrmChooseCarForDriver_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
         getinfo()
         starter = True
     End Sub

@@ -275,7 +275,7 @@ sqltext(txfath.Text.Trim), sqltext(txnational.Text.Trim), sqltext(txident.Text.T
 
     End Sub
 
-    Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles txnotes.TextChanged
+    Private Sub txnotes_TextChanged(sender As Object, e As EventArgs) Handles txnotes.TextChanged
 
     End Sub
 

@@ -12,13 +12,13 @@ Public Class FrmInfoModi
         Me.WindowState = FormWindowState.Minimized
     End Sub
 
-    Private Sub FrmInfo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmInfoModi_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         starter = False
         label1.Text = Me.Text
         dt.Value = Now
     End Sub
 
-    Private Sub FrmInfo_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
+    Private Sub FrmInfoModi_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
         loader()
         ' Cities are filled only after this flag is set, so binding the province lists in loader
         ' does not build city lists. getoldinfo must run after it, so that setting a province

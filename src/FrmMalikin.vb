@@ -7,7 +7,7 @@ Public Class FrmMalikin
         Me.Close()
     End Sub
 
-    Private Sub FrmUsers_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmMalikin_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         label1.Text = Text
     End Sub
 
@@ -26,7 +26,7 @@ Public Class FrmMalikin
         lst.SelectedIndex = -1
 
     End Sub
-    Private Sub FrmUsers_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+    Private Sub FrmMalikin_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         getinfo()
     End Sub
 

@@ -28,7 +28,7 @@ Public Class FrmMissionsMidy
 
     End Sub
 
-    Private Sub FrmMissions_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmMissionsMidy_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         cmbeesss = False
         STARTER = False
         If caser.Trim = "تعديل" Then
@@ -325,7 +325,7 @@ Public Class FrmMissionsMidy
         f(FrmMoardin)
     End Sub
 
-    Private Sub FrmMissions_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
+    Private Sub FrmMissionsMidy_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
 
 
         filllists()

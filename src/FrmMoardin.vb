@@ -5,7 +5,7 @@ Public Class FrmMoardin
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Me.Close()
     End Sub
-    Private Sub FrmUsers_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmMoardin_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         label1.Text = Me.Text
     End Sub
 
@@ -37,7 +37,7 @@ Public Class FrmMoardin
         lst.SelectedIndex = -1
 
     End Sub
-    Private Sub FrmUsers_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
+    Private Sub FrmMoardin_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
         getinfo()
     End Sub
 

@@ -24,7 +24,7 @@ Public Class FrmModiMissions
         Me.WindowState = FormWindowState.Minimized
     End Sub
 
-    Private Sub FrmMissions_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmModiMissions_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         label1.Text = Me.Text
         scaned = False
         theNew()
@@ -275,7 +275,7 @@ Public Class FrmModiMissions
     ''' organization and supplier by SelectedValue, which only exists once the data sources are
     ''' bound.
     ''' </summary>
-    Private Sub FrmMissions_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
+    Private Sub FrmModiMissions_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
         filllists()
         getinfo()
 

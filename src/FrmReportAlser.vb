@@ -17,7 +17,7 @@ Public Class FrmReportAlser
         Me.WindowState = FormWindowState.Minimized
     End Sub
 
-    Private Sub FrmReportsRefDetails_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub FrmReportAlser_Load(sender As Object, e As EventArgs) Handles Me.Load
         For i = 0 To lsmohafaza.Count - 1
             ls1.Add(New mohafaza With {.id = lsmohafaza(i).id, .thename = lsmohafaza(i).thename, .notes = lsmohafaza(i).notes})
             ls2.Add(New mohafaza With {.id = lsmohafaza(i).id, .thename = lsmohafaza(i).thename, .notes = lsmohafaza(i).notes})
@@ -34,7 +34,7 @@ Public Class FrmReportAlser
         cmbof.SelectedIndex = -1
     End Sub
 
-    Private Sub FrmReportsRefDetails_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+    Private Sub FrmReportAlser_Shown(sender As Object, e As EventArgs) Handles Me.Shown
 
     End Sub
 

@@ -16,13 +16,13 @@ Public Class FrmReportIntelakJeha
         Me.WindowState = FormWindowState.Minimized
     End Sub
 
-    Private Sub FrmReportsRefDetails_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmReportIntelakJeha_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         txname.Text = ""
         dtf.Value = Now
         dtt.Value = Now
     End Sub
 
-    Private Sub FrmReportsRefDetails_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
+    Private Sub FrmReportIntelakJeha_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
 
     End Sub
 

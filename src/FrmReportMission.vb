@@ -11,7 +11,7 @@ Public Class FrmReportMission
         Me.WindowState = FormWindowState.Minimized
     End Sub
 
-    Private Sub FrmReportsRefDetails_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub FrmReportMission_Load(sender As Object, e As EventArgs) Handles Me.Load
         dtf.Value = Now
         dtt.Value = Now
         If isdone = 1 Then
@@ -28,7 +28,7 @@ Public Class FrmReportMission
 
     End Sub
 
-    Private Sub FrmReportsRefDetails_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+    Private Sub FrmReportMission_Shown(sender As Object, e As EventArgs) Handles Me.Shown
 
     End Sub
 

@@ -143,7 +143,7 @@ Public Class FrmReportMissionByDriver
         filer()
     End Sub
 
-    Private Sub FrmReportMissionByMoard_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmReportMissionByDriver_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Both pickers start at today, so the first query covers a single day.
         dtf.Value = Now
         dtt.Value = Now

@@ -88,7 +88,7 @@ Public Class FrmReportMissionByREf
         filer()
     End Sub
 
-    Private Sub FrmReportMissionByMoard_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmReportMissionByREf_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If isdone = 1 Then
             Me.Text = "المهمات المنفذة بحسب الريفرنس"
         Else

@@ -13,14 +13,14 @@ Public Class FrmReportRehlat
         Me.WindowState = 1
     End Sub
 
-    Private Sub FrmReportsRefDetails_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmReportRehlat_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         label1.Text = Me.Text
         STARTER = False
         dtf.Value = Now
 
     End Sub
 
-    Private Sub FrmReportsRefDetails_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
+    Private Sub FrmReportRehlat_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
         dgv.Rows.Clear()
         filler()
         STARTER = True

@@ -21,7 +21,7 @@ Public Class FrmReportsRefDetailsBymoaredDriver
     Public jeha As String
     Public count As String
     Public caser As String
-    Private Sub FrmReportsRefDetails_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub FrmReportsRefDetailsBymoaredDriver_Load(sender As Object, e As EventArgs) Handles Me.Load
         Select Case caser
             Case "moared"
                 Me.Text = "المهمات  المنفذة و الغير منفذة لهذا المورد"
@@ -36,7 +36,7 @@ Public Class FrmReportsRefDetailsBymoaredDriver
 
     End Sub
 
-    Private Sub FrmReportsRefDetails_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+    Private Sub FrmReportsRefDetailsBymoaredDriver_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         If caser = "driver" Then
             cmb.DataSource = lstdrivers
             cmb.DisplayMember = "threenames"

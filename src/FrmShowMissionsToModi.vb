@@ -10,7 +10,7 @@ Public Class FrmShowMissionsToModi
         Me.WindowState = FormWindowState.Minimized
     End Sub
 
-    Private Sub FrmReportsRefDetails_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmShowMissionsToModi_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Text = "تعديل المهمات"
         label1.Text = Me.Text
     End Sub

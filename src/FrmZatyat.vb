@@ -5,7 +5,7 @@ Public Class FrmZatyat
         Me.Close()
     End Sub
 
-    Private Sub FrmUsers_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmZatyat_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         label1.Text = Me.Text
     End Sub
