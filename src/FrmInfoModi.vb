@@ -130,31 +130,31 @@ Public Class FrmInfoModi
     End Sub
     Public Function saver() As Boolean
         If cmbmohon.SelectedIndex = -1 Then
-            MsgBox("اختر محافظة الانطلاق", 48, "تنبيه")
+            MsgBox("اختر محافظة الانطلاق", MsgBoxStyle.Exclamation, "تنبيه")
             Return False
         End If
         If cmbcity1.SelectedIndex = -1 Then
-            MsgBox("اختر مدينة الانطلاق", 48, "تنبيه")
+            MsgBox("اختر مدينة الانطلاق", MsgBoxStyle.Exclamation, "تنبيه")
             Return False
         End If
         If txjiha1.Text.Length = 0 Then
-            MsgBox("اختر وجهة الانطلاق", 48, "تنبيه")
+            MsgBox("اختر وجهة الانطلاق", MsgBoxStyle.Exclamation, "تنبيه")
             Return False
         End If
         If cmbmohexpire.SelectedIndex = -1 Then
-            MsgBox("اختر محافظة الوصول", 48, "تنبيه")
+            MsgBox("اختر محافظة الوصول", MsgBoxStyle.Exclamation, "تنبيه")
             Return False
         End If
         If cmbcity2.SelectedIndex = -1 Then
-            MsgBox("اختر مدينة الوصول", 48, "تنبيه")
+            MsgBox("اختر مدينة الوصول", MsgBoxStyle.Exclamation, "تنبيه")
             Return False
         End If
         If txjeha2.Text.Length = 0 Then
-            MsgBox("اختر وجهة الوصول", 48, "تنبيه")
+            MsgBox("اختر وجهة الوصول", MsgBoxStyle.Exclamation, "تنبيه")
             Return False
         End If
         If cmbdriver.SelectedIndex < 0 Then
-            MsgBox("اختر السائق", 48, "تنبيه")
+            MsgBox("اختر السائق", MsgBoxStyle.Exclamation, "تنبيه")
             Return False
         End If
 
@@ -174,7 +174,7 @@ Public Class FrmInfoModi
     End Function
     Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
         If saver() Then
-            MsgBox("تم التعديل بنجاح", 64, "تعديل")
+            MsgBox("تم التعديل بنجاح", MsgBoxStyle.Information, "تعديل")
             ' k picks the report to refresh: 1 for all trips, 2 for the single report. Any other
             ' value refreshes nothing.
             If k = 1 Then

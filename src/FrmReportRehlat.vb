@@ -9,8 +9,7 @@ Public Class FrmReportRehlat
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        ' 1 is FormWindowState.Minimized.
-        Me.WindowState = 1
+        Me.WindowState = FormWindowState.Minimized
     End Sub
 
     Private Sub FrmReportRehlat_Load(sender As Object, e As EventArgs) Handles MyBase.Load
