@@ -42,7 +42,7 @@ Public Class FrmCars
     End Sub
 
     Private mylst As New List(Of cars)
-    Private Class KindListt
+    Private Class KindList
         Property thename As String
     End Class
 

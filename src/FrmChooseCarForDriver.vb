@@ -117,7 +117,7 @@ Public Class FrmChooseCarForDriver
         End If
     End Sub
 
-    Private Class KindListt
+    Private Class KindList
         Public Property thename As String
     End Class
 End Class

@@ -30,7 +30,7 @@ Partial Class FrmDrivers
         Me.lbfath = New System.Windows.Forms.Label()
         Me.lbname = New System.Windows.Forms.Label()
         Me.lbnational = New System.Windows.Forms.Label()
-        Me.lbfathzzz = New System.Windows.Forms.Label()
+        Me.lbfathtitle = New System.Windows.Forms.Label()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.Label7 = New System.Windows.Forms.Label()
@@ -211,17 +211,17 @@ Partial Class FrmDrivers
         Me.lbnational.TabIndex = 11
         Me.lbnational.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'lbfathzzz
+        'lbfathtitle
         '
-        Me.lbfathzzz.BackColor = System.Drawing.Color.Silver
-        Me.lbfathzzz.Font = New System.Drawing.Font("Calibri", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point)
-        Me.lbfathzzz.ForeColor = System.Drawing.Color.Black
-        Me.lbfathzzz.Location = New System.Drawing.Point(622, 61)
-        Me.lbfathzzz.Name = "lbfathzzz"
-        Me.lbfathzzz.Size = New System.Drawing.Size(92, 26)
-        Me.lbfathzzz.TabIndex = 12
-        Me.lbfathzzz.Text = "اسم الأب"
-        Me.lbfathzzz.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbfathtitle.BackColor = System.Drawing.Color.Silver
+        Me.lbfathtitle.Font = New System.Drawing.Font("Calibri", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point)
+        Me.lbfathtitle.ForeColor = System.Drawing.Color.Black
+        Me.lbfathtitle.Location = New System.Drawing.Point(622, 61)
+        Me.lbfathtitle.Name = "lbfathtitle"
+        Me.lbfathtitle.Size = New System.Drawing.Size(92, 26)
+        Me.lbfathtitle.TabIndex = 12
+        Me.lbfathtitle.Text = "اسم الأب"
+        Me.lbfathtitle.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'Label5
         '
@@ -1150,7 +1150,7 @@ Partial Class FrmDrivers
         Me.Controls.Add(Me.Label7)
         Me.Controls.Add(Me.Label6)
         Me.Controls.Add(Me.Label5)
-        Me.Controls.Add(Me.lbfathzzz)
+        Me.Controls.Add(Me.lbfathtitle)
         Me.Controls.Add(Me.lbnational)
         Me.Controls.Add(Me.lbname)
         Me.Controls.Add(Me.lbfath)
@@ -1178,7 +1178,7 @@ Partial Class FrmDrivers
     Friend WithEvents lbfath As Label
     Friend WithEvents lbname As Label
     Friend WithEvents lbnational As Label
-    Friend WithEvents lbfathzzz As Label
+    Friend WithEvents lbfathtitle As Label
     Friend WithEvents Label5 As Label
     Friend WithEvents Label6 As Label
     Friend WithEvents Label7 As Label

@@ -541,7 +541,7 @@ sqltext(txfath.Text.Trim), sqltext(txnational.Text.Trim), sqltext(txident.Text.T
 
     End Sub
 
-    Private Sub lbfathzzz_Click(sender As Object, e As EventArgs) Handles lbfathzzz.Click
+    Private Sub lbfathzzz_Click(sender As Object, e As EventArgs) Handles lbfathtitle.Click
 
     End Sub
 

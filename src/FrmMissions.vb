@@ -3,7 +3,7 @@ Imports FastReport.BarCode
 Imports Newtonsoft.Json
 
 Public Class FrmMissions
-    Public cmbeesss As Boolean
+    Public fillcities As Boolean
     Public scaned As Boolean
     Public GID As String
     Dim mohlist1, mohlist2 As New List(Of mohafaza)
@@ -19,7 +19,7 @@ Public Class FrmMissions
     End Sub
 
     Private Sub FrmMissions_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        cmbeesss = False
+        fillcities = False
 
         label1.Text = Me.Text
         STARTER = False
@@ -237,7 +237,7 @@ Public Class FrmMissions
     Private Sub FrmMissions_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         filllists()
 
-        cmbeesss = True
+        fillcities = True
         STARTER = True
     End Sub
 
@@ -339,10 +339,10 @@ done, esc(lbser.Text), esc(userfullname), esc(userfullname), esc(txext.Text.Trim
         Dim mes As String = rw(sql)
         If mes.Trim = "Ok" Then
 
-            Dim typer As New List(Of ider)
+            Dim ider As New List(Of ider)
             sql = $"Select max(id) as 'id' from allof where gid = '{GID}'"
-            typer = JsonConvert.DeserializeObject(Of List(Of ider))(rw(sql))
-            id = typer(0).id
+            ider = JsonConvert.DeserializeObject(Of List(Of ider))(rw(sql))
+            id = ider(0).id
 
 
             Dim sqlp As String = "insert into pathes (gid,thename,kind)values"
@@ -368,7 +368,7 @@ done, esc(lbser.Text), esc(userfullname), esc(userfullname), esc(txext.Text.Trim
             If mes.Trim = "Ok" Then
 
                 mes = bsmloadimage(id, pic.Image, "mission")
-                If Val(mes) = typer(0).id Then
+                If Val(mes) = ider(0).id Then
                     MsgBox("تم الحفظ بنجاح", MsgBoxStyle.Information, "حفظ")
                     Return True
                 End If
@@ -393,7 +393,7 @@ done, esc(lbser.Text), esc(userfullname), esc(userfullname), esc(txext.Text.Trim
     End Function
 
     Private Sub cmbmohon_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbmohon.SelectedIndexChanged
-        If cmbeesss = False Then
+        If fillcities = False Then
             Return
         End If
         cmbcity1.DataSource = Nothing
@@ -415,7 +415,7 @@ done, esc(lbser.Text), esc(userfullname), esc(userfullname), esc(txext.Text.Trim
     End Sub
 
     Private Sub cmbmohexpire_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbmohexpire.SelectedIndexChanged
-        If cmbeesss = False Then
+        If fillcities = False Then
             Return
         End If
         cmbcity2.DataSource = Nothing

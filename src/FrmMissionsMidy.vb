@@ -4,7 +4,7 @@ Imports Newtonsoft.Json
 
 Public Class FrmMissionsMidy
 
-    Public cmbeesss As Boolean
+    Public fillcities As Boolean
     Public scaned As Boolean
     Public GID As String
     Public idd As Integer
@@ -29,7 +29,7 @@ Public Class FrmMissionsMidy
     End Sub
 
     Private Sub FrmMissionsMidy_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        cmbeesss = False
+        fillcities = False
         STARTER = False
         If caser.Trim = "تعديل" Then
             Me.Text = "تعديل مهمة"
@@ -329,7 +329,7 @@ Public Class FrmMissionsMidy
 
 
         filllists()
-        cmbeesss = True
+        fillcities = True
         getinfo()
         STARTER = True
     End Sub
@@ -400,11 +400,11 @@ Public Class FrmMissionsMidy
     End Sub
     Private Function saver() As Boolean
 
-        Dim do1 As Integer = 0
-        If chdone.Checked = True Then do1 = 1
+        Dim done As Integer = 0
+        If chdone.Checked = True Then done = 1
 
-        Dim ddd1 As Integer = 0
-        If chbolisa.Checked = True Then ddd1 = 1
+        Dim bolisa As Integer = 0
+        If chbolisa.Checked = True Then bolisa = 1
 
 
         Dim mysql As String = $"Insert into allof (gid, dton, mohon, cityon, jehaon, dtexpire, mohexpire, cityexpire, jehaexpire, driverid
@@ -412,7 +412,7 @@ Public Class FrmMissionsMidy
 '{Me.GID}','{Format(Me.dton.Value, "yyyy-MM-dd")}','{esc(cmbmohon.Text.Trim)}','{esc(cmbcity1.Text.Trim)}','{esc(txjiha1.Text.Trim)}','{Format(Me.dtoff.Value, "yyyy-MM-dd")}',
 '{esc(cmbmohexpire.Text.Trim)}','{esc(cmbcity2.Text.Trim)}','{esc(txjeha2.Text.Trim)}',{cmbdriver.SelectedValue},{cmbcar.SelectedValue},'{esc(txref.Text.Trim)}',
 '{Format(Me.dtstart.Value, "yyyy-MM-dd")}','{Format(Me.dtend.Value, "yyyy-MM-dd")}',{cmbfrom.SelectedValue},{cmbmoared.SelectedValue},
-'{esc(txhelps.Text.Trim)}','{esc(txquant.Text.Trim)}','{esc(lberia.Text.Trim)}',{do1},'{esc(Me.lbser.Text)}','{esc(pastnewuser)}','{esc(userfullname)}','{esc(txext.Text.Trim)}','{esc(txnotes.Text.Trim)}',{ddd1})"
+'{esc(txhelps.Text.Trim)}','{esc(txquant.Text.Trim)}','{esc(lberia.Text.Trim)}',{done},'{esc(Me.lbser.Text)}','{esc(pastnewuser)}','{esc(userfullname)}','{esc(txext.Text.Trim)}','{esc(txnotes.Text.Trim)}',{bolisa})"
         Dim msg As String
 
         msg = rw(mysql)
@@ -496,7 +496,7 @@ Public Class FrmMissionsMidy
     End Function
 
     Private Sub cmbmohon_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbmohon.SelectedIndexChanged
-        If cmbeesss = True Then
+        If fillcities = True Then
 
             cmbcity1.DataSource = Nothing
             If cmbmohon.SelectedIndex >= 0 Then
@@ -517,7 +517,7 @@ Public Class FrmMissionsMidy
     End Sub
 
     Private Sub cmbmohexpire_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbmohexpire.SelectedIndexChanged
-        If cmbeesss = True Then
+        If fillcities = True Then
 
             cmbcity2.DataSource = Nothing
             If cmbmohexpire.SelectedIndex >= 0 Then

@@ -337,8 +337,8 @@ Public Class FrmModiMissions
     End Function
 
     Private Function saver() As Boolean
-        Dim donne As Integer = 0
-        If chdone.Checked Then donne = 1
+        Dim done As Integer = 0
+        If chdone.Checked Then done = 1
 
         ' Placeholders 9, 10, 14, 15 and 19 are unquoted because they take numeric ids and the 0/1
         ' done flag. Dates are written as yyyy-MM-dd.
@@ -349,13 +349,13 @@ Public Class FrmModiMissions
 '{12}','{13}',{14},{15},
 '{16}','{17}','{18}',{19},'{20}')", sq(GID), Format(dton.Value, "yyyy-MM-dd"), sq(cmbmohon.Text.Trim), sq(txcity1.Text.Trim), sq(txjiha1.Text.Trim), Format(dtoff.Value, "yyyy-MM-dd"),
                                                             sq(cmbmohexpire.Text.Trim), sq(txcity2.Text.Trim), sq(txjeha2.Text.Trim), cmbdriver.SelectedValue, cmbcar.SelectedValue, sq(txref.Text.Trim),
-                                                            Format(dtstart.Value, "yyyy-MM-dd"), Format(dtend.Value, "yyyy-MM-dd"), cmbfrom.SelectedValue, cmbmoared.SelectedValue, sq(txhelps.Text.Trim), sq(txquant.Text.Trim), sq(txereas.Text.Trim), donne, sq(lbser.Text.Trim))
+                                                            Format(dtstart.Value, "yyyy-MM-dd"), Format(dtend.Value, "yyyy-MM-dd"), cmbfrom.SelectedValue, cmbmoared.SelectedValue, sq(txhelps.Text.Trim), sq(txquant.Text.Trim), sq(txereas.Text.Trim), done, sq(lbser.Text.Trim))
 
         Dim res = rw(sto)
         ' rw is expected to return "Ok" on success. Any other text is shown to the user as the
         ' error.
         If res.Trim = "Ok" Then
-            Dim sel As String = "insert into pathes (gid,thename)values"
+            Dim batch As String = "insert into pathes (gid,thename)values"
             Dim vl As String = ""
             Dim ssto As String = ","
             ' The placeholder row is switched off during the loop so it is not inserted as an
@@ -366,7 +366,7 @@ Public Class FrmModiMissions
                 vl = vl & String.Format("('{0}','{1}')", sq(GID), sq(Trim(dgv(0, i).Value))) & ssto
             Next
             dgv.AllowUserToAddRows = True
-            vl = sel & vl
+            vl = batch & vl
             res = rw(vl)
             ' A failed path insert takes back the mission row written under this GID.
             If res.Trim <> "Ok" Then rw(String.Format("Delete from allof where gid = '{0}'", sq(GID)))
@@ -392,60 +392,60 @@ Public Class FrmModiMissions
     Private Sub getinfo()
         Dim sto As String = String.Format("Select * from allof where id = {0}", idd)
         Dim res As String = rw(sto)
-        Dim lsorgna As New List(Of allof)
+        Dim allof As New List(Of allof)
 
-        lsorgna = JsonConvert.DeserializeObject(Of List(Of allof))(res)
+        allof = JsonConvert.DeserializeObject(Of List(Of allof))(res)
 
         ' The mission for idd must exist. An empty result makes index 0 throw.
-        oldgid = lsorgna(0).gid.Trim
+        oldgid = allof(0).gid.Trim
 
-        dton.Value = lsorgna(0).dton
-        dtoff.Value = lsorgna(0).dtexpire
+        dton.Value = allof(0).dton
+        dtoff.Value = allof(0).dtexpire
 
-        cmbmohon.Text = lsorgna(0).mohon.Trim
-        cmbmohexpire.Text = lsorgna(0).mohexpire.Trim
-        txcity1.Text = lsorgna(0).cityon
-        txcity2.Text = lsorgna(0).cityexpire
-        txjiha1.Text = lsorgna(0).jehaon.Trim
-        txjeha2.Text = lsorgna(0).jehaexpire.Trim
+        cmbmohon.Text = allof(0).mohon.Trim
+        cmbmohexpire.Text = allof(0).mohexpire.Trim
+        txcity1.Text = allof(0).cityon
+        txcity2.Text = allof(0).cityexpire
+        txjiha1.Text = allof(0).jehaon.Trim
+        txjeha2.Text = allof(0).jehaexpire.Trim
 
         ' Each candidate is selected in turn until the value matches. With no match nothing stays
         ' selected: under Mono the first -1 moves the box to its first item and the second leaves
         ' it blank. Each step also fires SelectedIndexChanged, so lbphone follows along.
         For i = 0 To cmbdriver.Items.Count - 1
             cmbdriver.SelectedIndex = i
-            If cmbdriver.SelectedValue = lsorgna(0).driverid Then Exit For
+            If cmbdriver.SelectedValue = allof(0).driverid Then Exit For
         Next
-        If cmbdriver.SelectedValue <> lsorgna(0).driverid Then cmbdriver.SelectedIndex = -1 : cmbdriver.SelectedIndex = -1
+        If cmbdriver.SelectedValue <> allof(0).driverid Then cmbdriver.SelectedIndex = -1 : cmbdriver.SelectedIndex = -1
 
         For i = 0 To cmbcar.Items.Count - 1
             cmbcar.SelectedIndex = i
-            If cmbcar.SelectedValue = lsorgna(0).carid Then Exit For
+            If cmbcar.SelectedValue = allof(0).carid Then Exit For
         Next
-        If cmbcar.SelectedValue <> lsorgna(0).carid Then cmbcar.SelectedIndex = -1 : cmbcar.SelectedIndex = -1
+        If cmbcar.SelectedValue <> allof(0).carid Then cmbcar.SelectedIndex = -1 : cmbcar.SelectedIndex = -1
 
-        txref.Text = lsorgna(0).theref
-        dtstart.Value = lsorgna(0).dtstart
-        dtend.Value = lsorgna(0).dtend
-        lbser.Text = lsorgna(0).alser.Trim
+        txref.Text = allof(0).theref
+        dtstart.Value = allof(0).dtstart
+        dtend.Value = allof(0).dtend
+        lbser.Text = allof(0).alser.Trim
 
         For i = 0 To cmbfrom.Items.Count - 1
             cmbfrom.SelectedIndex = i
-            If cmbfrom.SelectedValue = lsorgna(0).orgid Then Exit For
+            If cmbfrom.SelectedValue = allof(0).orgid Then Exit For
         Next
-        If cmbfrom.SelectedValue <> lsorgna(0).orgid Then cmbfrom.SelectedIndex = -1 : cmbfrom.SelectedIndex = -1
+        If cmbfrom.SelectedValue <> allof(0).orgid Then cmbfrom.SelectedIndex = -1 : cmbfrom.SelectedIndex = -1
 
         For i = 0 To cmbmoared.Items.Count - 1
             cmbmoared.SelectedIndex = i
-            If cmbmoared.SelectedValue = lsorgna(0).moaredid Then Exit For
+            If cmbmoared.SelectedValue = allof(0).moaredid Then Exit For
         Next
-        If cmbmoared.SelectedValue <> lsorgna(0).moaredid Then cmbmoared.SelectedIndex = -1 : cmbmoared.SelectedIndex = -1
+        If cmbmoared.SelectedValue <> allof(0).moaredid Then cmbmoared.SelectedIndex = -1 : cmbmoared.SelectedIndex = -1
 
-        txhelps.Text = lsorgna(0).help.Trim
-        txquant.Text = lsorgna(0).quant.Trim
-        txereas.Text = lsorgna(0).erias.Trim
+        txhelps.Text = allof(0).help.Trim
+        txquant.Text = allof(0).quant.Trim
+        txereas.Text = allof(0).erias.Trim
         ' Any value other than 1 leaves the box unchecked, as theNew left it.
-        If lsorgna(0).done = 1 Then chdone.Checked = True
+        If allof(0).done = 1 Then chdone.Checked = True
         dgv.Rows.Clear()
         ' Rows are added with the placeholder off, so Rows.Count - 1 is the newly added row.
         dgv.AllowUserToAddRows = False
@@ -463,7 +463,7 @@ Public Class FrmModiMissions
         lbcount.Text = String.Format("({0}) خط السير مفصل", dgv.Rows.Count - 1)
 
         pic.Image = Nothing
-        Dim imgPath As String = String.Format("http://{0}/missionimg/{1}.jpg", htmlserver, lsorgna(0).id)
+        Dim imgPath As String = String.Format("http://{0}/missionimg/{1}.jpg", htmlserver, allof(0).id)
         Try
             Dim request As HttpWebRequest = HttpWebRequest.Create(imgPath)
             Using response As HttpWebResponse = request.GetResponse()

@@ -18,22 +18,22 @@ Public Class FrmZatyat
     End Sub
     Sub filer()
         dgv.Rows.Clear()
-        Dim lstdrivers As List(Of Drivers) = chosen()
-        For i = 0 To lstdrivers.Count - 1
+        Dim listed As List(Of Drivers) = chosen()
+        For i = 0 To listed.Count - 1
             dgv.Rows.Add()
             Dim idx = dgv.Rows.Count - 1
             ' Every row starts ticked, so printing covers all drivers until some are unticked.
             dgv.Item(0, idx).Value = "True"
-            dgv.Item(1, idx).Value = lstdrivers.Item(i).fullname
-            dgv.Item(2, idx).Value = lstdrivers.Item(i).natio
-            dgv.Item(3, idx).Value = lstdrivers.Item(i).ident
-            dgv.Item(4, idx).Value = lstdrivers.Item(i).mob1
-            dgv.Item(5, idx).Value = lstdrivers.Item(i).mob2
-            dgv.Item(6, idx).Value = lstdrivers.Item(i).almalekname
-            dgv.Item(7, idx).Value = findcar(lstdrivers.Item(i).carid)
-            dgv.Item(8, idx).Value = lstdrivers.Item(i).notes
+            dgv.Item(1, idx).Value = listed.Item(i).fullname
+            dgv.Item(2, idx).Value = listed.Item(i).natio
+            dgv.Item(3, idx).Value = listed.Item(i).ident
+            dgv.Item(4, idx).Value = listed.Item(i).mob1
+            dgv.Item(5, idx).Value = listed.Item(i).mob2
+            dgv.Item(6, idx).Value = listed.Item(i).almalekname
+            dgv.Item(7, idx).Value = findcar(listed.Item(i).carid)
+            dgv.Item(8, idx).Value = listed.Item(i).notes
             dgv.Item(9, idx).Value = "عرض الهوية"
-            dgv.Item(10, idx).Value = lstdrivers.Item(i).id
+            dgv.Item(10, idx).Value = listed.Item(i).id
         Next
         lbquant.Text = dgv.Rows.Count
     End Sub
