@@ -37,10 +37,8 @@ Public Class FrmAllMissions
                 dgv.Item(3, lastrow).Value = allof(i).carno
                 dgv.Item(4, lastrow).Value = allof(i).jehaon
                 dgv.Item(5, lastrow).Value = allof(i).jehaexpire
-                Dim start As DateTime = allof(i).dtstart.Date
-                Dim finish As DateTime = allof(i).dtend.Date
-                dgv.Item(6, lastrow).Value = start
-                dgv.Item(7, lastrow).Value = finish
+                dgv.Item(6, lastrow).Value = allof(i).dtstart.Date
+                dgv.Item(7, lastrow).Value = allof(i).dtend.Date
                 dgv.Item(8, lastrow).Value = allof(i).alser
                 dgv.Item(9, lastrow).Value = allof(i).help
                 dgv.Item(10, lastrow).Value = allof(i).quant

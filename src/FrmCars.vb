@@ -85,7 +85,7 @@ Public Class FrmCars
             ' Marks the car as deleted instead of removing the row. getinfo only loads del = 0, so
             ' it drops out of the lists.
             Dim mystr As String = $"Update cars set del =1 where id = {mylst(lst.SelectedIndex).id}"
-            Dim myresult As String = rw(mystr)
+            rw(mystr)
             getinfo()
 
         End If
@@ -97,7 +97,7 @@ Public Class FrmCars
         myw = InputBox("ادخل اسم المرور الجديد", "تعديل")
         If myw.Trim = "" Then Exit Sub
         Dim mystr As String = $"Update cars set moror = '{sqlsafe(myw.Trim)}' where id = {mylst(lst.SelectedIndex).id}"
-        Dim myresult As String = rw(mystr)
+        rw(mystr)
         getinfo()
     End Sub
 
@@ -113,7 +113,7 @@ Public Class FrmCars
             myw = ""
         End If
         Dim mystr As String = $"Update cars set kind = '{sqlsafe(myw.Trim)}' where id = {mylst(lst.SelectedIndex).id}"
-        Dim myresult As String = rw(mystr)
+        rw(mystr)
         getinfo()
     End Sub
 
@@ -127,7 +127,7 @@ Public Class FrmCars
             myw = ""
         End If
         Dim mystr As String = $"Update cars set colr = '{sqlsafe(myw.Trim)}' where id = {mylst(lst.SelectedIndex).id}"
-        Dim myresult As String = rw(mystr)
+        rw(mystr)
         getinfo()
     End Sub
 
@@ -184,7 +184,7 @@ Public Class FrmCars
             myw = ""
         End If
         Dim mystr As String = $"Update cars set modl = '{sqlsafe(myw.Trim)}' where id = {mylst(lst.SelectedIndex).id}"
-        Dim myresult As String = rw(mystr)
+        rw(mystr)
         getinfo()
     End Sub
 
@@ -199,7 +199,7 @@ Public Class FrmCars
             myw = ""
         End If
         Dim mystr As String = $"Update cars set details = '{sqlsafe(myw.Trim)}' where id = {mylst(lst.SelectedIndex).id}"
-        Dim myresult As String = rw(mystr)
+        rw(mystr)
         getinfo()
     End Sub
 
@@ -216,7 +216,7 @@ Public Class FrmCars
             End If
         Next
         Dim mystr As String = $"Update cars set no = '{sqlsafe(myw.Trim)}' where id = {mylst(lst.SelectedIndex).id}"
-        Dim myresult As String = rw(mystr)
+        rw(mystr)
         getinfo()
     End Sub
 

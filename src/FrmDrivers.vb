@@ -1,5 +1,4 @@
 Imports System.Net
-Imports System.Net.Http
 Imports Newtonsoft.Json
 Public Class FrmDrivers
     Private mylst As New List(Of Drivers)
@@ -114,7 +113,6 @@ Public Class FrmDrivers
                 lbimage.BackColor = Color.White
                 lbimage.Text = $"http://{ConnectToHtmlServer.htmlserver}/drvimg/{mylst(inde).id}.jpg"
                 pic.Image = Nothing
-                Dim client As HttpClient = New HttpClient()
                 Dim url = $"http://{ConnectToHtmlServer.htmlserver}/drvimg/{mylst(inde).id}.jpg"
                 Dim request As HttpWebRequest = HttpWebRequest.Create(url)
                 Try

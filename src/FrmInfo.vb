@@ -94,7 +94,6 @@ Public Class FrmInfo
         If cmbdriver.SelectedIndex < 0 Then
             lbphone.Text = ""
         Else
-            Dim id As Integer = publican.lstdrivers(cmbdriver.SelectedIndex).carid
             lbphone.Text = publican.lstdrivers(cmbdriver.SelectedIndex).mob1
 
             Dim fin As Boolean = False
@@ -160,9 +159,7 @@ Public Class FrmInfo
     End Function
 
     Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
-        Dim iscurrect As Boolean
-        iscurrect = saver()
-        If iscurrect Then
+        If saver() Then
             MsgBox("تم الحفظ بنجاح", MsgBoxStyle.Information, "حفظ")
             thenew()
         End If

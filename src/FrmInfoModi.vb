@@ -112,7 +112,6 @@ Public Class FrmInfoModi
         End If
         ' SelectedIndex is used as an index into publican.lstdrivers. This relies on cmbdriver
         ' being bound to that same list in the same order.
-        Dim carid As Integer = publican.lstdrivers(cmbdriver.SelectedIndex).carid
         lbphone.Text = publican.lstdrivers(cmbdriver.SelectedIndex).mob1
         Dim found As Boolean = False
         ' Steps the car selection through every item and stops on the driver's car. If no car

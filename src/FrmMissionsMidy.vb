@@ -1,5 +1,4 @@
 Imports System.Net
-Imports System.Net.Http
 Imports Newtonsoft.Json
 
 Public Class FrmMissionsMidy
@@ -619,8 +618,6 @@ Public Class FrmMissionsMidy
         lberia.Text = allof(0).erias.Trim
         If allof(0).done = 1 Then chdone.Checked = True
 
-        Dim tmpgid = allof(0).gid.Trim
-
         dgv.Rows.Clear()
         dgveria.Rows.Clear()
 
@@ -673,13 +670,8 @@ Public Class FrmMissionsMidy
         dgv.AllowUserToAddRows = True
         dgveria.AllowUserToAddRows = True
 
-        Dim picsp As String
-        picsp = $"http://{htmlserver}/missionimg/{allof(0).id}.jpg"
-
-
         pic.Image = Nothing
 
-        Dim cli = New HttpClient
         Dim picpath As String = $"http://{htmlserver}/missionimg/{allof(0).id}.jpg"
 
         Try

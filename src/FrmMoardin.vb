@@ -66,7 +66,7 @@ Public Class FrmMoardin
         ' A soft delete: the row stays and only its flag changes, so the reload drops it from the
         ' list.
         Dim cmdstring As String = $"Update moared set del =1 where id = {mylst(lst.SelectedIndex).id}"
-        Dim rr As String = rw(cmdstring)
+        rw(cmdstring)
         getinfo()
     End Sub
 

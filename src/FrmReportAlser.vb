@@ -55,10 +55,8 @@ Public Class FrmReportAlser
             dgv.Item(0, dgv.Rows.Count - 1).Value = lz(j).theref & "\" & lz(j).ext
             dgv.Item(1, dgv.Rows.Count - 1).Value = lz(j).mohon & " - " & lz(j).cityon & " - " & lz(j).jehaon
             dgv.Item(2, dgv.Rows.Count - 1).Value = lz(j).mohexpire & " - " & lz(j).cityexpire & " - " & lz(j).jehaexpire
-            Dim bb As Date = lz(j).dtstart.Date
-            Dim bb1 As Date = lz(j).dtend.Date
-            dgv.Item(3, dgv.Rows.Count - 1).Value = bb
-            dgv.Item(4, dgv.Rows.Count - 1).Value = bb1
+            dgv.Item(3, dgv.Rows.Count - 1).Value = lz(j).dtstart.Date
+            dgv.Item(4, dgv.Rows.Count - 1).Value = lz(j).dtend.Date
             dgv.Item(5, dgv.Rows.Count - 1).Value = lz(j).alser
             dgv.Item(6, dgv.Rows.Count - 1).Value = lz(j).id
             dgv.Item(7, dgv.Rows.Count - 1).Value = "عرض و تعديل"

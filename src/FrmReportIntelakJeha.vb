@@ -50,11 +50,9 @@ Public Class FrmReportIntelakJeha
                 dgv.Item(3, c).Value = dsp(i).mohon & " - " & dsp(i).cityon & " - " & dsp(i).jehaon
                 dgv.Item(4, c).Value = dsp(i).mohexpire & " - " & dsp(i).cityexpire & " - " & dsp(i).jehaexpire
 
-                Dim d1 As Date = dsp(i).dtstart.Date
-                Dim d2 As Date = dsp(i).dtend.Date
 
-                dgv.Item(5, c).Value = d1
-                dgv.Item(6, c).Value = d2
+                dgv.Item(5, c).Value = dsp(i).dtstart.Date
+                dgv.Item(6, c).Value = dsp(i).dtend.Date
                 dgv.Item(7, c).Value = dsp(i).id
                 dgv.Item(8, c).Value = "عرض و تعديل"
                 dgv.Item(9, c).Value = "تكرار"

@@ -65,10 +65,8 @@ Public Class FrmReportMission
                 dgv.Item(3, lastrow).Value = items(I).carno
                 dgv.Item(4, lastrow).Value = items(I).jehaon
                 dgv.Item(5, lastrow).Value = items(I).jehaexpire
-                Dim dtsta As Date = items(I).dtstart.Date
-                Dim dtend As Date = items(I).dtend.Date
-                dgv.Item(6, lastrow).Value = dtsta
-                dgv.Item(7, lastrow).Value = dtend
+                dgv.Item(6, lastrow).Value = items(I).dtstart.Date
+                dgv.Item(7, lastrow).Value = items(I).dtend.Date
                 dgv.Item(8, lastrow).Value = items(I).alser
                 dgv.Item(9, lastrow).Value = items(I).help
                 dgv.Item(10, lastrow).Value = items(I).quant

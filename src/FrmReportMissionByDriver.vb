@@ -103,12 +103,10 @@ Public Class FrmReportMissionByDriver
                     dgv.Item(4, kk).Value = s(i).jehaon
                     dgv.Item(5, kk).Value = s(i).jehaexpire
                     ' The time of day is dropped, so 14:30 on a day becomes midnight of that day.
-                    Dim dts As DateTime = s(i).dtstart.Date
-                    Dim dte As DateTime = s(i).dtend.Date
                     ' Column indexes follow the designer's column order. dgv_CellClick also reads
                     ' 15, 18 and 19, so moving a column breaks both places.
-                    dgv.Item(6, kk).Value = dts
-                    dgv.Item(7, kk).Value = dte
+                    dgv.Item(6, kk).Value = s(i).dtstart.Date
+                    dgv.Item(7, kk).Value = s(i).dtend.Date
                     dgv.Item(8, kk).Value = s(i).alser
                     dgv.Item(9, kk).Value = s(i).help
                     dgv.Item(10, kk).Value = s(i).quant

@@ -57,10 +57,8 @@ Public Class FrmReportMissionByMoard
             dgv.Item(3, nrow).Value = lst(i).carno
             dgv.Item(4, nrow).Value = lst(i).jehaon
             dgv.Item(5, nrow).Value = lst(i).jehaexpire
-            Dim s As Date = lst(i).dtstart.Date
-            Dim s1 As Date = lst(i).dtend.Date
-            dgv.Item(6, nrow).Value = s
-            dgv.Item(7, nrow).Value = s1
+            dgv.Item(6, nrow).Value = lst(i).dtstart.Date
+            dgv.Item(7, nrow).Value = lst(i).dtend.Date
             dgv.Item(8, nrow).Value = lst(i).alser
             dgv.Item(9, nrow).Value = lst(i).help
             dgv.Item(10, nrow).Value = lst(i).quant

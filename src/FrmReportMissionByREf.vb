@@ -50,10 +50,8 @@ Public Class FrmReportMissionByREf
             dgv.Item(3, tot).Value = res.Item(i).carno
             dgv.Item(4, tot).Value = res.Item(i).jehaon
             dgv.Item(5, tot).Value = res.Item(i).jehaexpire
-            Dim d1 As Date = res.Item(i).dtstart.Date
-            Dim d2 As Date = res.Item(i).dtend.Date
-            dgv.Item(6, tot).Value = d1
-            dgv.Item(7, tot).Value = d2
+            dgv.Item(6, tot).Value = res.Item(i).dtstart.Date
+            dgv.Item(7, tot).Value = res.Item(i).dtend.Date
             dgv.Item(8, tot).Value = res.Item(i).alser
             dgv.Item(9, tot).Value = res.Item(i).help
             dgv.Item(10, tot).Value = res.Item(i).quant
@@ -100,19 +98,17 @@ Public Class FrmReportMissionByREf
 
     Private Sub dgv_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgv.CellClick
         If e.ColumnIndex >= 0 AndAlso e.RowIndex >= 0 Then
-            With Me
-                FrmMissionsMidy.idd = Val(dgv.Item(15, e.RowIndex).Value)
+            FrmMissionsMidy.idd = Val(dgv.Item(15, e.RowIndex).Value)
 
-                If e.ColumnIndex = 18 Then
-                    FrmMissionsMidy.caser = "تعديل"
-                    f(FrmMissionsMidy)
-                End If
-                If e.ColumnIndex = 19 Then
-                    FrmMissionsMidy.caser = "تكرار"
-                    f(FrmMissionsMidy)
+            If e.ColumnIndex = 18 Then
+                FrmMissionsMidy.caser = "تعديل"
+                f(FrmMissionsMidy)
+            End If
+            If e.ColumnIndex = 19 Then
+                FrmMissionsMidy.caser = "تكرار"
+                f(FrmMissionsMidy)
 
-                End If
-            End With
+            End If
 
         End If
     End Sub

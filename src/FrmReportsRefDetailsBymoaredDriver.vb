@@ -55,7 +55,6 @@ Public Class FrmReportsRefDetailsBymoaredDriver
             Return
         End If
         Dim varer As String = ""
-        txref.Text.Trim()
         Select Case caser
             Case "moared"
                 varer = String.Format("Select *,(select moror + ' ' + no as carno from cars where cars.id = allof.carid)  as 'carno', (select fname + ' ' +fath + ' ' +  lname  from drivers where drivers.id = allof.driverid)  as 'dname' , (select mob1  from drivers where drivers.id = allof.driverid)  as 'dphone' , (select thename from orgna where orgna.id = allof.orgid)  as 'oname'  from allof where moaredid= '{0}' And theref ='{1}'", cmb.SelectedValue, txref.Text.Trim().Replace("'", "''"))
@@ -82,10 +81,8 @@ Public Class FrmReportsRefDetailsBymoaredDriver
             dgv.Item(2, u).Value = ls11.Item(i).carno
             dgv.Item(3, u).Value = ls11.Item(i).mohon & " " & ls11.Item(i).cityon & " " & ls11.Item(i).jehaon
             dgv.Item(4, u).Value = ls11.Item(i).mohexpire & " " & ls11.Item(i).cityexpire & " " & ls11.Item(i).jehaexpire
-            Dim ster As Date = ls11.Item(i).dtstart.Date
-            Dim sndr As Date = ls11.Item(i).dtend.Date
-            dgv.Item(5, u).Value = ster
-            dgv.Item(6, u).Value = sndr
+            dgv.Item(5, u).Value = ls11.Item(i).dtstart.Date
+            dgv.Item(6, u).Value = ls11.Item(i).dtend.Date
             dgv.Item(7, u).Value = ls11.Item(i).alser
             dgv.Item(8, u).Value = ls11.Item(i).help
             dgv.Item(9, u).Value = ls11.Item(i).quant

@@ -80,7 +80,7 @@ Public Class FrmZatyat
         Dim rep = New Report
         Dim filnam = ""
         Dim filnamcsv = ""
-        Dim ap = My.Application.Info.DirectoryPath.ToString
+        Dim ap = My.Application.Info.DirectoryPath
         If Not ap.Trim.EndsWith("\") Then
             ap = ap.Trim + "\"
         End If

@@ -36,7 +36,6 @@ Module ImageLoader
             DataBasePassword = "<LOCAL_DATABASE_PASSWORD>"
         End If
 
-        Dim httpClient As HttpClient = client
         Dim imgbyte As Byte()
         Dim ms As New MemoryStream
         Dim lstpi As New List(Of paket)
@@ -57,7 +56,7 @@ Module ImageLoader
         content.Headers.ContentType = New Headers.MediaTypeHeaderValue("application/json")
 
         Dim uri = New Uri(mylink.Trim())
-        Dim myresponsemessage As HttpResponseMessage = Await httpClient.PostAsync(uri, content)
+        Dim myresponsemessage As HttpResponseMessage = Await client.PostAsync(uri, content)
         If myresponsemessage.IsSuccessStatusCode = False Then
             MsgBox("Inqury Error " & Environment.NewLine & myresponsemessage.ReasonPhrase, MsgBoxStyle.Critical, "!!!!")
             ' A failed status shows a message and returns an empty JSON array instead of throwing.
@@ -65,6 +64,6 @@ Module ImageLoader
         End If
 
         Dim resulte As String = Await myresponsemessage.Content.ReadAsStringAsync
-        Return resulte.ToString
+        Return resulte
     End Function
 End Module
