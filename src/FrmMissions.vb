@@ -1,5 +1,3 @@
-Imports System.Net.Mail
-Imports FastReport.BarCode
 Imports Newtonsoft.Json
 
 Public Class FrmMissions

@@ -1,5 +1,3 @@
-Imports System.Data.SqlClient
-Imports System.Net.Http
 Imports Newtonsoft.Json
 Public Class FrmReportMissionByREf
     Public caser As Integer
