@@ -248,7 +248,7 @@ Public Class FrmDrivers
             id = cmbmalekname.SelectedValue
         End If
         If cmbmalekname.Text.Trim = "" Then
-            id = "0"
+            id = 0
         End If
         comad = String.Format("insert into drivers(fname,lname,fath,natio,ident,mob1,mob2,malekornot,notes,almalekid,carid) values
                     ('{0}','{1}','{2}','{3}','{4}','{5}','{6}','{7}','{8}',{9},{10})", sqltext(txname.Text.Trim), sqltext(txlast.Text.Trim),

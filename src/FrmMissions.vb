@@ -358,7 +358,7 @@ done, esc(lbser.Text), esc(userfullname), esc(userfullname), esc(txext.Text.Trim
             Next
             dgv.AllowUserToAddRows = True
             dgveria.AllowUserToAddRows = True
-            ' now; with no area rows the last route row keeps its comma
+            ' With no area rows the last route row keeps its comma.
             sqlpsub = sqlp & sqlpsub.TrimEnd(","c)
 
             ' exec this query

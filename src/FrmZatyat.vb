@@ -99,7 +99,7 @@ Public Class FrmZatyat
             Dim car = findcar(xx(i).carid)
             Dim moror As String
             Dim noo As String
-            Dim snd = New String(2) {}
+            Dim snd As String()
             moror = ""
             noo = ""
             ' When findcar finds no car it returns "#", and both car fields stay empty. Otherwise
