@@ -539,7 +539,7 @@ sqltext(txfath.Text.Trim), sqltext(txnational.Text.Trim), sqltext(txident.Text.T
 
     End Sub
 
-    Private Sub lbfathzzz_Click(sender As Object, e As EventArgs) Handles lbfathtitle.Click
+    Private Sub lbfathtitle_Click(sender As Object, e As EventArgs) Handles lbfathtitle.Click
 
     End Sub
 

@@ -50,7 +50,6 @@ Public Class FrmReportIntelakJeha
                 dgv.Item(3, c).Value = dsp(i).mohon & " - " & dsp(i).cityon & " - " & dsp(i).jehaon
                 dgv.Item(4, c).Value = dsp(i).mohexpire & " - " & dsp(i).cityexpire & " - " & dsp(i).jehaexpire
 
-
                 dgv.Item(5, c).Value = dsp(i).dtstart.Date
                 dgv.Item(6, c).Value = dsp(i).dtend.Date
                 dgv.Item(7, c).Value = dsp(i).id
