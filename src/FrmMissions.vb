@@ -311,12 +311,6 @@ Public Class FrmMissions
         Next
     End Sub
 
-    ' doubles single quotes so a value stays inside its SQL string literal
-    Private Function esc(ByVal s As String) As String
-        If s Is Nothing Then Return s
-        Return s.Replace("'", "''")
-    End Function
-
     Private Function saver() As Boolean
         Dim id As String = "0"
         Dim done As Integer = 0

@@ -478,12 +478,6 @@ Public Class FrmMissionsMidy
 
     End Function
 
-    ' doubles single quotes so a value stays inside its SQL string literal
-    Private Function esc(ByVal s As String) As String
-        If s Is Nothing Then Return s
-        Return s.Replace("'", "''")
-    End Function
-
     Private Function ct(tx As TextBox, st As String) As Boolean
 
         If tx.Text.Length = 0 Then

@@ -23,4 +23,9 @@ Module publican
         frm.Show()
         frm.BringToFront()
     End Sub
+    ' doubles single quotes so a value stays inside its SQL string literal
+    Public Function esc(ByVal s As String) As String
+        If s Is Nothing Then Return s
+        Return s.Replace("'", "''")
+    End Function
 End Module
